@@ -1,0 +1,69 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Net
+Public Class Form1
+    Private DBConnection As SqlConnection
+
+    Private Sub btnPay_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+
+
+    Public Sub doSend()
+        Dim appConstants As New Common.Constants
+        DBConnection = New SqlConnection(appConstants.DBConnection)
+        ' Only the text before the first space of t_name is kept, so "A B" yields "A". Only
+        ' mobiles of exactly nine characters are read.
+        Dim SQL = "SELECT CASE CHARINDEX(' ', t_name, 1) WHEN 0 THEN t_name ELSE SUBSTRING(t_name, 1, CHARINDEX(' ', t_name, 1) - 1) END as t_name, t_mobile From brivovia where t_mobile <> '' and len(t_mobile) = 9"
+        Dim CMD As New SqlCommand(SQL, DBConnection)
+        Try
+            CMD.Connection.Open()
+            Dim dr As SqlDataReader = CMD.ExecuteReader()
+
+
+            ' One web request is sent per row while the reader keeps the connection open. The
+            ' Finally block closes it even if a send throws.
+            While dr.Read()
+
+                Dim name = "G'day, "
+                ' An empty first name falls back to the "G'day, " greeting.
+                If dr("t_name") <> "" Then
+                    name = dr("t_name") & ", "
+                End If
+
+
+                Dim webClient As WebClient = New WebClient
+                webClient.Headers.Add("user-agent", "Mozilla/4.0 (compatible; MSIE 6.0; Windows NT 5.2; .NET CLR 1.0.3705;)")
+
+                webClient.QueryString.Add("username", "YOUR_SMS_USERNAME")
+                webClient.QueryString.Add("password", "YOUR_SMS_PASSWORD")
+                ' The nine stored digits get the +61 prefix, e.g. 412345678 becomes +61412345678.
+                webClient.QueryString.Add("to", "+61" & dr("t_mobile"))
+                webClient.QueryString.Add("from", "BrivoviaPizza")
+                webClient.QueryString.Add("message", name + "we have a new App, get 10% off your first order! Download iPhone: http://links.example/ios Android: http://links.example/android or: www.shop.example")
+                webClient.QueryString.Add("ref", "456")
+                webClient.QueryString.Add("maxsplit", "1")
+
+                Dim resultString As String = "http://api.smsbroadcast.com.au/api-adv.php"
+                Dim result = webClient.OpenRead(resultString)
+
+                Dim reader As StreamReader = New StreamReader(result)
+                Dim json As String = reader.ReadToEnd()
+                result.Close()
+                reader.Close()
+            End While
+
+        Catch ex As Exception
+
+        Finally
+            CMD.Connection.Close()
+        End Try
+    End Sub
+
+
+End Class

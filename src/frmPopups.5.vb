@@ -1,0 +1,73 @@
+Partial Public Class frmPopups
+    Inherits MetroFramework.Forms.MetroForm
+
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+
+        If checkForErrors() = 1 Then
+
+            If checkForErrorsAgain() = 0 Then
+
+                Me.Close()
+
+            Else
+
+                MetroFramework.MetroMessageBox.Show(Me, "The Type for each popup has to have a different name!!", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+
+            End If
+
+        ElseIf checkForErrors() = 2 Then
+
+            MetroFramework.MetroMessageBox.Show(Me, "There was an error with your input. Please enter text and numbers in the boxes then try again.", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Returns 1 when filled-in names repeat; falling through without a Return yields 0, which the
+    ''' save handler reads as no duplicates.
+    ''' </summary>
+    Function checkForErrorsAgain() As Integer
+
+        Dim type1 As String = t_type_1.Text
+        Dim type2 As String = t_type_2.Text
+        Dim type3 As String = t_type_3.Text
+        Dim type4 As String = t_type_4.Text
+
+        ' Only boxes filled in order from the first are compared. With box 3 empty, just boxes 1
+        ' and 2 are checked, and with box 1 or 2 empty nothing is.
+        If type1 <> "" And type2 <> "" And type3 <> "" And type4 <> "" Then
+
+            If type1 = type2 Or
+                type1 = type3 Or
+                    type1 = type4 Or
+                        type2 = type3 Or
+                            type2 = type4 Or
+                                type3 = type4 Then
+
+
+                Return 1
+            End If
+
+        ElseIf type1 <> "" And type2 <> "" And type3 <> "" Then
+
+            If type1 = type2 Or
+                type1 = type3 Or
+                    type2 = type3 Then
+
+                Return 1
+
+            End If
+
+        ElseIf type1 <> "" And type2 <> "" Then
+
+            If type1 = type2 Then
+
+                Return 1
+
+            End If
+
+        End If
+
+    End Function
+End Class
