@@ -215,6 +215,19 @@ Partial Public Class frmMain
         End Try
         tokenSource.Dispose()
     End Sub
+
+    Function doGetStoresForCurrentChain(ByVal t_storeID As Integer, ByVal token As Threading.CancellationToken) As Integer
+        ' Runs off the UI thread, so it opens its own connection rather than the shared one.
+        token.ThrowIfCancellationRequested()
+        Dim k As New Common.Constants
+        Using conn As New SqlConnection(k.DBConnection)
+            Dim cmd As New SqlCommand("select count(*) from storesLinked where t_storeID = @storeID", conn)
+            cmd.Parameters.AddWithValue("@storeID", t_storeID)
+            conn.Open()
+            token.ThrowIfCancellationRequested()
+            Return CInt(cmd.ExecuteScalar())
+        End Using
+    End Function
     Private Sub btnLogout_Click(sender As Object, e As EventArgs) Handles btnLogout.Click
         cboStores.Visible = False
         btnLogout.Visible = False

@@ -1,0 +1,271 @@
+' HTTP stand-in for the push, SMS (wholesale and broadcast), payment-gateway and DalviVia services.
+' Accepted requests are kept in memory, printed to stdout and readable as JSON at
+' GET /_records/push|wholesalesms|smsbroadcast|gateway. The gateway declines every payment unless a
+' test first calls POST /_gateway/next-paid, which makes only the next payment paid.
+Imports System.Globalization
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports System.Text.Json.Nodes
+Imports System.Threading
+Imports Microsoft.Data.Sqlite
+Imports <xmlns:soap="http://schemas.xmlsoap.org/soap/envelope/">
+Imports <xmlns:d="https://orders.example/OrdersWS/DalviVia/">
+
+Public Module HttpHosts
+    Const SoapNs = "https://orders.example/OrdersWS/DalviVia/"
+    Private ReadOnly Records As New Dictionary(Of String, List(Of JsonObject)) From {
+        {"push", New List(Of JsonObject)}, {"wholesalesms", New List(Of JsonObject)},
+        {"smsbroadcast", New List(Of JsonObject)}, {"gateway", New List(Of JsonObject)}}
+    Private db As String, nextPaid As Boolean, lastID As Integer = 1000
+
+    Public Sub Start(port As Integer, dbPath As String)
+        db = dbPath
+        Dim l As New HttpListener()
+        l.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        l.Start()
+        Dim t As New Thread(Sub()
+                                Do
+                                    Dim c = l.GetContext()
+                                    Try
+                                        Serve(c)
+                                    Catch ex As Exception
+                                        Console.WriteLine("HTTP error: " & ex.Message)
+                                        c.Response.Abort()
+                                    End Try
+                                Loop
+                            End Sub) With {.IsBackground = True}
+        t.Start()
+    End Sub
+
+    Private Sub Serve(c As HttpListenerContext)
+        Dim rq = c.Request, path = rq.Url.AbsolutePath, auth = rq.Headers("Authorization")
+        Dim body = New StreamReader(rq.InputStream, Encoding.UTF8).ReadToEnd()
+        Dim status = 200, type = "application/json", answer As String, rec As JsonObject = Nothing
+        Select Case rq.HttpMethod & " " & path
+            Case "POST /api/v1/notifications"
+                Dim n As JsonObject = Nothing
+                Try
+                    n = JsonNode.Parse(body).AsObject()
+                Catch
+                End Try
+                Dim appID = If(n?("app_id")?.ToString(), "")
+                status = 400
+                If auth Is Nothing OrElse Not auth.StartsWith("Basic ") OrElse auth.Length < 7 Then
+                    answer = Errors("Please include a case-sensitive header of Authorization: Basic <YOUR-REST-API-KEY-HERE>.")
+                ElseIf n Is Nothing Then
+                    answer = Errors("Request body is not valid JSON.")
+                ElseIf appID = "" Then
+                    answer = Errors("You must include app_id.")
+                ElseIf n("contents") Is Nothing Then
+                    answer = Errors("Notification contents must not be null for any languages.")
+                Else
+                    status = 200
+                    rec = n
+                    rec("id") = Guid.NewGuid().ToString()
+                    rec("recipients") = Recipients(appID)
+                    answer = New JsonObject From {{"id", rec("id").ToString()}, {"recipients", CInt(rec("recipients"))}}.ToJsonString()
+                End If
+
+            Case "POST /api/v2/send-sms.json"
+                Dim f = Form(body), key = ""
+                Try
+                    key = Encoding.UTF8.GetString(Convert.FromBase64String(auth.Substring(6)))
+                Catch
+                End Try
+                If Not auth?.StartsWith("Basic ") OrElse Not key.Contains(":") Then
+                    status = 401
+                    answer = SmsError("AUTH_FAILED", "Invalid authentication credentials")
+                ElseIf Text(f, "to") = "" OrElse Text(f, "message") = "" Then
+                    status = 400
+                    answer = SmsError("FIELD_EMPTY", "Required fields: message, to")
+                Else
+                    Dim len = Text(f, "message").Length, id = Interlocked.Increment(lastID)
+                    rec = f
+                    rec("message_id") = id
+                    rec("sms") = If(len <= 160, 1, (len + 152) \ 153)
+                    answer = New JsonObject From {{"message_id", id}, {"send_at", Date.UtcNow.ToString("yyyy-MM-dd HH:mm:ss")},
+                        {"recipients", Text(f, "to").Split(","c).Length}, {"sms", CInt(rec("sms"))},
+                        {"error", New JsonObject From {{"code", "SUCCESS"}, {"description", "OK"}}}}.ToJsonString()
+                End If
+
+            Case "GET /api-adv.php"
+                Dim q = Form(rq.Url.Query.TrimStart("?"c))
+                type = "text/plain"
+                If Text(q, "username") = "" OrElse Text(q, "password") = "" Then
+                    answer = "ERROR: Username or password is incorrect"
+                ElseIf Text(q, "to") = "" OrElse Text(q, "message") = "" Then
+                    answer = "ERROR: Missing to or message"
+                Else
+                    answer = ""
+                    For Each dest In Text(q, "to").Split(","c)
+                        Dim r = JsonNode.Parse(q.ToJsonString()).AsObject(), id = Interlocked.Increment(lastID)
+                        r("to") = dest
+                        r("id") = id
+                        Keep("smsbroadcast", r)
+                        answer &= "OK: " & dest & ": " & id & vbLf
+                    Next
+                End If
+
+            Case "POST /vpcdps"
+                Dim f = Form(body), bad = ""
+                type = "text/plain"
+                For Each k In {"vpc_Version", "vpc_Command", "vpc_AccessCode", "vpc_Merchant", "vpc_Amount", "vpc_MerchTxnRef", "vpc_CardNum", "vpc_CardExp"}
+                    If bad = "" AndAlso Text(f, k) = "" Then bad = k
+                Next
+                If bad = "" AndAlso Not Text(f, "vpc_Amount") Like "#*" OrElse Text(f, "vpc_Amount") Like "*[!0-9]*" Then bad = "vpc_Amount"
+                If bad = "" AndAlso (Text(f, "vpc_CardNum") Like "*[!0-9]*" OrElse Text(f, "vpc_CardNum").Length < 13) Then bad = "vpc_CardNum"
+                Dim paid = False, id = Interlocked.Increment(lastID)
+                If bad = "" Then
+                    SyncLock Records
+                        paid = nextPaid
+                        nextPaid = False
+                    End SyncLock
+                End If
+                Dim code = If(bad <> "", "7", If(paid, "0", "2"))
+                Dim a As New List(Of String)
+                For Each k In {"vpc_Version", "vpc_Command", "vpc_Locale", "vpc_Merchant", "vpc_Amount", "vpc_OrderInfo", "vpc_MerchTxnRef"}
+                    If f.ContainsKey(k) Then a.Add(k & "=" & Uri.EscapeDataString(Text(f, k)))
+                Next
+                a.Add("vpc_TxnResponseCode=" & code)
+                a.Add("vpc_Message=" & Uri.EscapeDataString(If(bad <> "", "Invalid field: " & bad, If(paid, "Approved", "Declined"))))
+                a.Add("vpc_TransactionNo=" & id)
+                a.Add("vpc_AcqResponseCode=" & If(paid, "00", "05"))
+                a.Add("vpc_CSCResultCode=" & If(Text(f, "vpc_CardSecurityCode") = "", "U", If(paid, "M", "N")))
+                If paid Then a.Add("vpc_ReceiptNo=" & Date.UtcNow.ToString("yyMMdd") & id & "&vpc_AuthorizeId=" & (id Mod 1000000).ToString("000000") & "&vpc_BatchNo=" & Date.UtcNow.ToString("yyyyMMdd"))
+                answer = String.Join("&", a)
+                ' Card details are masked in the record and on stdout.
+                Dim card = Text(f, "vpc_CardNum")
+                If card.Length > 4 Then f("vpc_CardNum") = New String("x"c, card.Length - 4) & card.Substring(card.Length - 4)
+                If f.ContainsKey("vpc_CardSecurityCode") Then f("vpc_CardSecurityCode") = "xxx"
+                rec = f
+                rec("vpc_TxnResponseCode") = code
+                rec("vpc_TransactionNo") = id
+
+            Case "POST /_gateway/next-paid"
+                SyncLock Records
+                    nextPaid = True
+                End SyncLock
+                answer = "{""nextPaid"":true}"
+
+            Case "POST /DalviVia_WS.asmx"
+                type = "text/xml; charset=utf-8"
+                answer = Soap(body, rq.Headers("SOAPAction"), status)
+
+            Case Else
+                If rq.HttpMethod = "GET" AndAlso path.StartsWith("/_records/") AndAlso Records.ContainsKey(path.Substring(10)) Then
+                    SyncLock Records
+                        answer = "[" & String.Join(",", Records(path.Substring(10)).Select(Function(x) x.ToJsonString())) & "]"
+                    End SyncLock
+                Else
+                    status = 404
+                    answer = Errors("Not found: " & rq.HttpMethod & " " & path)
+                End If
+        End Select
+        If rec IsNot Nothing Then Keep(path.Replace("/api/v1/notifications", "push").Replace("/api/v2/send-sms.json", "wholesalesms").Replace("/vpcdps", "gateway"), rec)
+        Console.WriteLine("HTTP " & rq.HttpMethod & " " & rq.Url.PathAndQuery & " -> " & status)
+        Dim bytes = Encoding.UTF8.GetBytes(answer)
+        c.Response.StatusCode = status
+        c.Response.ContentType = type
+        c.Response.ContentLength64 = bytes.Length
+        c.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        c.Response.Close()
+    End Sub
+
+    Private Sub Keep(kind As String, r As JsonObject)
+        SyncLock Records
+            Records(kind).Add(r)
+        End SyncLock
+        Console.WriteLine("  " & kind & " " & r.ToJsonString())
+    End Sub
+
+    Private Function Form(s As String) As JsonObject
+        Dim o As New JsonObject
+        For Each p In s.Split("&"c, StringSplitOptions.RemoveEmptyEntries)
+            Dim i = (p & "=").IndexOf("="c)
+            o(WebUtility.UrlDecode(p.Substring(0, i))) = WebUtility.UrlDecode(If(i < p.Length, p.Substring(i + 1), ""))
+        Next
+        Return o
+    End Function
+
+    Private Function Text(o As JsonObject, k As String) As String
+        Return If(o(k)?.ToString(), "")
+    End Function
+
+    Private Function Errors(msg As String) As String
+        Return New JsonObject From {{"errors", New JsonArray(CType(msg, JsonNode))}}.ToJsonString()
+    End Function
+
+    Private Function SmsError(code As String, msg As String) As String
+        Return New JsonObject From {{"error", New JsonObject From {{"code", code}, {"description", msg}}}}.ToJsonString()
+    End Function
+
+    Private Function Connect() As SqliteConnection
+        Dim cn As New SqliteConnection("Data Source=" & db & ";Mode=ReadOnly")
+        cn.Open()
+        Return cn
+    End Function
+
+    ' Users with push on who signed up at, or ordered from, the store whose app this is.
+    Private Function Recipients(appID As String) As Integer
+        Try
+            Using cn = Connect(), cmd = cn.CreateCommand()
+                cmd.CommandText = "select count(*) from users where t_push = 1 and t_show = 1 and (t_storeID in (select t_storeID from inviteStores where t_secret = $a) or t_userID in (select t_customerID from orders where t_storeID in (select t_storeID from inviteStores where t_secret = $a)))"
+                cmd.Parameters.AddWithValue("$a", appID)
+                Return CInt(cmd.ExecuteScalar())
+            End Using
+        Catch
+            Return 0
+        End Try
+    End Function
+
+    Private Function Soap(body As String, action As String, ByRef status As Integer) As String
+        Dim x As XElement, id As Integer, op As XElement = Nothing
+        Try
+            x = XElement.Parse(body)
+            op = x.<soap:Body>.Elements().First()
+        Catch
+        End Try
+        status = 500
+        If op Is Nothing OrElse action?.Trim(""""c) <> SoapNs & op.Name.LocalName OrElse op.Name.Namespace <> SoapNs OrElse op.Name.LocalName <> "doPrintOrder" Then
+            Return Fault("soap:Client", "Server did not recognize the value of HTTP Header SOAPAction: " & action & ".")
+        End If
+        If Not Integer.TryParse(op.<d:t_orderID>.Value, id) Then Return Fault("soap:Client", "t_orderID is missing or not a number.")
+        Dim lines = PrintOrder(id)
+        If lines Is Nothing Then Return Fault("soap:Server", "Order " & id & " was not found.")
+        status = 200
+        Return "<?xml version=""1.0"" encoding=""utf-8""?>" &
+            <soap:Envelope><soap:Body><d:doPrintOrderResponse><d:doPrintOrderResult>
+                <%= From l In lines Select <d:string><%= l %></d:string> %>
+            </d:doPrintOrderResult></d:doPrintOrderResponse></soap:Body></soap:Envelope>.ToString(SaveOptions.DisableFormatting)
+    End Function
+
+    Private Function Fault(code As String, msg As String) As String
+        Return "<?xml version=""1.0"" encoding=""utf-8""?>" &
+            <soap:Envelope><soap:Body><soap:Fault><faultcode><%= code %></faultcode><faultstring><%= msg %></faultstring><detail/></soap:Fault></soap:Body></soap:Envelope>.ToString(SaveOptions.DisableFormatting)
+    End Function
+
+    ' The receipt lines frmMain reads: a six-character tag, then the text. Element 0 is not shown.
+    Private Function PrintOrder(id As Integer) As List(Of String)
+        Using cn = Connect(), cmd = cn.CreateCommand()
+            cmd.CommandText = "select ifnull(s.t_store, ''), o.t_date, ifnull(u.t_name, ''), o.t_delivery, o.t_discount, o.t_deliveryFee, o.t_total, (select t_card from orderPayment where t_orderID = o.t_orderID) from orders o left join stores s on s.t_storeID = o.t_storeID left join users u on u.t_userID = o.t_customerID where o.t_orderID = $id"
+            cmd.Parameters.AddWithValue("$id", id)
+            Using r = cmd.ExecuteReader()
+                If Not r.Read() Then Return Nothing
+                Dim money = Function(i As Integer) "$" & If(r.IsDBNull(i), 0, r.GetDouble(i)).ToString("0.00", CultureInfo.InvariantCulture)
+                Dim when = If(r.IsDBNull(1), "", r.GetString(1)), d As Date
+                If Date.TryParse(when, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then when = d.ToString("dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture)
+                Dim pickUp = r.IsDBNull(3) OrElse r.GetInt32(3) = 0
+                Dim card = If(r.IsDBNull(7), "", r.GetString(7))
+                Dim line = "<BLD3>" & New String("="c, 48)
+                Return New List(Of String) From {"<HEAD>" & id, "<BLD2>" & r.GetString(0),
+                    "<BLD1>Printed @ " & Date.Now.ToString("dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture), "<EMTY>",
+                    "<BLD2>Order #" & id, "<BLD1>Date: " & when, "<BLD1>Customer: " & r.GetString(2),
+                    "<BLD2>" & If(pickUp, "Pick Up", "Delivery"), line,
+                    "<BLD1>Discount: " & money(4), "<BLD1>Delivery Fee: " & If(pickUp, money(-1), money(5)),
+                    "<BLD2>Total: " & money(6),
+                    "<BLD3>Payment: " & If(card = "ACCT", "Cash", If(card = "LOYA", "Loyalty", "Credit Card")), line, "<EMTY>"}
+            End Using
+        End Using
+    End Function
+End Module

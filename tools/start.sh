@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Starts PrinoRa: builds it if needed, starts the stand-in hosts, and runs it under Mono
+# (under Xvfb when no DISPLAY is set).
+set -e
+cd "$(dirname "$0")/.."
+bash tools/setup.sh
+bash tools/hosts.sh "${PRINORA_DB:-data/prinora.db}"
+export MONO_IOMAP=all
+if [ -z "$DISPLAY" ]; then
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" mono src/bin/Debug/net48/PrinoRa.exe
+fi
+exec mono src/bin/Debug/net48/PrinoRa.exe
