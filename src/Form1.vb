@@ -49,7 +49,7 @@ Public Class Form1
                 webClient.QueryString.Add("ref", "456")
                 webClient.QueryString.Add("maxsplit", "1")
 
-                Dim resultString As String = "http://api.smsbroadcast.com.au/api-adv.php"
+                Dim resultString As String = appConstants.SmsBroadcastUrl
                 Dim result = webClient.OpenRead(resultString)
 
                 Dim reader As StreamReader = New StreamReader(result)

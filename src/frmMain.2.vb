@@ -425,6 +425,7 @@ Partial Public Class frmMain
         metroTabControl.TabPages.Add(metroTabPage2)
         metroTabControl.TabPages.Add(metroTabPage3)
         metroTabControl.TabPages.Add(metroTabPage4)
+        metroTabControl.TabPages.Add(metroTabPage7) 'invite
         metroTabControl.TabPages.Add(metroTabPage9)
         ' resetAll runs only at login, so this extra page follows the login store, not later store
         ' switches.

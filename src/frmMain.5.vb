@@ -81,7 +81,7 @@ Partial Public Class frmMain
         Dim messageTitle As String = t_message.Text.Trim
 
 
-        Dim request As HttpWebRequest = TryCast(WebRequest.Create("https://onesignal.com/api/v1/notifications"), HttpWebRequest)
+        Dim request As HttpWebRequest = TryCast(WebRequest.Create(New Common.Constants().PushUrl), HttpWebRequest)
 
         request.KeepAlive = True
         request.Method = "POST"
@@ -179,7 +179,7 @@ Partial Public Class frmMain
 
         ' iErrorCode starts at 0, so 0 means every check passed.
         If iErrorCode = 0 Then
-            MsgBox("good")
+            doPay()
         Else
             'We will return to the screen if the user input some invalid value
             MetroMessageBox.Show(Me, "Please enter all fields in the correct format then try again.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -197,9 +197,8 @@ Partial Public Class frmMain
         ' The month comes from the combo's position. Index 0 becomes "1", and single-digit months
         ' are not zero-padded.
         Dim vpc_CardExp As String = cboExm.SelectedIndex + 1
-        ' The same combo index also drives the year, offset from 2019. Month and year therefore
-        ' always move together.
-        Dim vpc_CardExpY As String = cboExm.SelectedIndex + 2019
+        ' The year combo lists the years from 2019, so its index is offset from 2019.
+        Dim vpc_CardExpY As String = cboExy.SelectedIndex + 2019
         Dim vpc_CardSecurityCode As String = t_thaicvn.Text
         ' The gateway expects the amount in cents. "12.50" becomes 1250. The Double-to-Integer
         ' conversion rounds half to even, so "12.345" becomes 1234.
@@ -208,8 +207,8 @@ Partial Public Class frmMain
         Dim vpc_OrderInfo As String = t_thaiinv.Text
         Dim t_software As String = "DalviVia"
         Dim i_transaction_complete As Integer = 0
-        ' vpc_CardExpY and vpc_CardExp are both strings, so + joins them as year then month. Index
-        ' 0 gives "2019" & "1" = "20191", and index 10 gives "2029" & "11" = "202911".
+        ' vpc_CardExpY and vpc_CardExp are both strings, so + joins them as year then month. Year
+        ' 2019 with month 1 gives "20191", and 2029 with month 11 gives "202911".
         i_transaction_complete = doProcess(vpc_MerchTxnRef, vpc_OrderInfo, vpc_Amount, vpc_CardNum, vpc_CardExpY + vpc_CardExp, vpc_CardSecurityCode, vpc_AccessCode, vpc_Merchant, t_software)
 
         If i_transaction_complete = 1 Then
@@ -275,7 +274,7 @@ Partial Public Class frmMain
             ' Every caller-supplied field is URL-encoded. Version, command, locale en_AU, currency
             ' AUD and gateway are fixed, and the amount is already an integer.
             Dim postData As String = "vpc_Version=1&vpc_Command=pay&vpc_AccessCode=" & WebUtility.UrlEncode(vpc_AccessCode) & "&vpc_Merchant=" & WebUtility.UrlEncode(vpc_Merchant) & "&vpc_Locale=en_AU&vpc_Currency=AUD&vpc_Gateway=ssl&vpc_Amount=" & vpc_Amount & "&vpc_OrderInfo=" & WebUtility.UrlEncode(vpc_OrderInfo) & "&vpc_MerchTxnRef=" & WebUtility.UrlEncode(vpc_MerchTxnRef) & "&vpc_CardNum=" & WebUtility.UrlEncode(vpc_CardNum) & "&vpc_CardExp=" & WebUtility.UrlEncode(vpc_CardExp) & "&vpc_CardSecurityCode=" & WebUtility.UrlEncode(vpc_CardSecurityCode) & ""
-            Dim url As String = "https://migs.mastercard.com.au/vpcdps"
+            Dim url As String = New Common.Constants().GatewayUrl
             Dim objReq As WebClient = New WebClient()
             objReq.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
             ' After URL encoding the body is pure ASCII, so ASCII encoding loses nothing on the

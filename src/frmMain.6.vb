@@ -473,7 +473,7 @@ Partial Public Class frmMain
             ' system ANSI code page for the bytes.
             secret = Convert.ToBase64String(System.Text.Encoding.Default.GetBytes(secret))
 
-            Dim myrequest As HttpWebRequest = WebRequest.Create("https://app.wholesalesms.com.au/api/v2/send-sms.json")
+            Dim myrequest As HttpWebRequest = WebRequest.Create(New Common.Constants().WholesaleSmsUrl)
             myrequest.Headers("Authorization") = "Basic " & secret
             myrequest.Method = "POST"
             myrequest.KeepAlive = True

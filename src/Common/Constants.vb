@@ -13,6 +13,30 @@ Namespace Common
             End Get
         End Property
 
+        Public ReadOnly Property PushUrl As String
+            Get
+                Return ConfigurationManager.AppSettings("PushUrl")
+            End Get
+        End Property
+
+        Public ReadOnly Property WholesaleSmsUrl As String
+            Get
+                Return ConfigurationManager.AppSettings("WholesaleSmsUrl")
+            End Get
+        End Property
+
+        Public ReadOnly Property SmsBroadcastUrl As String
+            Get
+                Return ConfigurationManager.AppSettings("SmsBroadcastUrl")
+            End Get
+        End Property
+
+        Public ReadOnly Property GatewayUrl As String
+            Get
+                Return ConfigurationManager.AppSettings("GatewayUrl")
+            End Get
+        End Property
+
     End Class
 
 End Namespace

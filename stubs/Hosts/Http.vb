@@ -60,11 +60,12 @@ Public Module HttpHosts
                 ElseIf n("contents") Is Nothing Then
                     answer = Errors("Notification contents must not be null for any languages.")
                 Else
+                    Dim id = Guid.NewGuid().ToString(), count = Recipients(appID)
                     status = 200
                     rec = n
-                    rec("id") = Guid.NewGuid().ToString()
-                    rec("recipients") = Recipients(appID)
-                    answer = New JsonObject From {{"id", rec("id").ToString()}, {"recipients", CInt(rec("recipients"))}}.ToJsonString()
+                    rec("id") = id
+                    rec("recipients") = count
+                    answer = New JsonObject From {{"id", id}, {"recipients", count}}.ToJsonString()
                 End If
 
             Case "POST /api/v2/send-sms.json"
@@ -73,19 +74,19 @@ Public Module HttpHosts
                     key = Encoding.UTF8.GetString(Convert.FromBase64String(auth.Substring(6)))
                 Catch
                 End Try
-                If Not auth?.StartsWith("Basic ") OrElse Not key.Contains(":") Then
+                If Not key.Contains(":") OrElse Not auth.StartsWith("Basic ") Then
                     status = 401
                     answer = SmsError("AUTH_FAILED", "Invalid authentication credentials")
                 ElseIf Text(f, "to") = "" OrElse Text(f, "message") = "" Then
                     status = 400
                     answer = SmsError("FIELD_EMPTY", "Required fields: message, to")
                 Else
-                    Dim len = Text(f, "message").Length, id = Interlocked.Increment(lastID)
+                    Dim len = Text(f, "message").Length, id = Interlocked.Increment(lastID), parts = If(len <= 160, 1, (len + 152) \ 153)
                     rec = f
                     rec("message_id") = id
-                    rec("sms") = If(len <= 160, 1, (len + 152) \ 153)
+                    rec("sms") = parts
                     answer = New JsonObject From {{"message_id", id}, {"send_at", Date.UtcNow.ToString("yyyy-MM-dd HH:mm:ss")},
-                        {"recipients", Text(f, "to").Split(","c).Length}, {"sms", CInt(rec("sms"))},
+                        {"recipients", Text(f, "to").Split(","c).Length}, {"sms", parts},
                         {"error", New JsonObject From {{"code", "SUCCESS"}, {"description", "OK"}}}}.ToJsonString()
                 End If
 
@@ -113,7 +114,7 @@ Public Module HttpHosts
                 For Each k In {"vpc_Version", "vpc_Command", "vpc_AccessCode", "vpc_Merchant", "vpc_Amount", "vpc_MerchTxnRef", "vpc_CardNum", "vpc_CardExp"}
                     If bad = "" AndAlso Text(f, k) = "" Then bad = k
                 Next
-                If bad = "" AndAlso Not Text(f, "vpc_Amount") Like "#*" OrElse Text(f, "vpc_Amount") Like "*[!0-9]*" Then bad = "vpc_Amount"
+                If bad = "" AndAlso (Text(f, "vpc_Amount") Like "*[!0-9]*" OrElse Val(Text(f, "vpc_Amount")) = 0) Then bad = "vpc_Amount"
                 If bad = "" AndAlso (Text(f, "vpc_CardNum") Like "*[!0-9]*" OrElse Text(f, "vpc_CardNum").Length < 13) Then bad = "vpc_CardNum"
                 Dim paid = False, id = Interlocked.Increment(lastID)
                 If bad = "" Then
@@ -162,7 +163,7 @@ Public Module HttpHosts
                     answer = Errors("Not found: " & rq.HttpMethod & " " & path)
                 End If
         End Select
-        If rec IsNot Nothing Then Keep(path.Replace("/api/v1/notifications", "push").Replace("/api/v2/send-sms.json", "wholesalesms").Replace("/vpcdps", "gateway"), rec)
+        If rec IsNot Nothing Then Keep(If(path = "/vpcdps", "gateway", If(path.Contains("sms"), "wholesalesms", "push")), rec)
         Console.WriteLine("HTTP " & rq.HttpMethod & " " & rq.Url.PathAndQuery & " -> " & status)
         Dim bytes = Encoding.UTF8.GetBytes(answer)
         c.Response.StatusCode = status
@@ -252,15 +253,15 @@ Public Module HttpHosts
             cmd.Parameters.AddWithValue("$id", id)
             Using r = cmd.ExecuteReader()
                 If Not r.Read() Then Return Nothing
-                Dim money = Function(i As Integer) "$" & If(r.IsDBNull(i), 0, r.GetDouble(i)).ToString("0.00", CultureInfo.InvariantCulture)
-                Dim when = If(r.IsDBNull(1), "", r.GetString(1)), d As Date
-                If Date.TryParse(when, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then when = d.ToString("dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture)
+                Dim money = Function(i As Integer) "$" & If(i < 0 OrElse r.IsDBNull(i), 0, r.GetDouble(i)).ToString("0.00", CultureInfo.InvariantCulture)
+                Dim dt = If(r.IsDBNull(1), "", r.GetString(1)), d As Date
+                If Date.TryParse(dt, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then dt = d.ToString("dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture)
                 Dim pickUp = r.IsDBNull(3) OrElse r.GetInt32(3) = 0
                 Dim card = If(r.IsDBNull(7), "", r.GetString(7))
                 Dim line = "<BLD3>" & New String("="c, 48)
                 Return New List(Of String) From {"<HEAD>" & id, "<BLD2>" & r.GetString(0),
                     "<BLD1>Printed @ " & Date.Now.ToString("dd/MM/yyyy HH:mm", CultureInfo.InvariantCulture), "<EMTY>",
-                    "<BLD2>Order #" & id, "<BLD1>Date: " & when, "<BLD1>Customer: " & r.GetString(2),
+                    "<BLD2>Order #" & id, "<BLD1>Date: " & dt, "<BLD1>Customer: " & r.GetString(2),
                     "<BLD2>" & If(pickUp, "Pick Up", "Delivery"), line,
                     "<BLD1>Discount: " & money(4), "<BLD1>Delivery Fee: " & If(pickUp, money(-1), money(5)),
                     "<BLD2>Total: " & money(6),
