@@ -5,6 +5,7 @@
 Imports System.Globalization
 Imports System.IO
 Imports System.Net
+Imports System.Net.Sockets
 Imports System.Text
 Imports System.Text.Json.Nodes
 Imports System.Threading
@@ -17,32 +18,74 @@ Public Module HttpHosts
     Private ReadOnly Records As New Dictionary(Of String, List(Of JsonObject)) From {
         {"push", New List(Of JsonObject)}, {"wholesalesms", New List(Of JsonObject)},
         {"smsbroadcast", New List(Of JsonObject)}, {"gateway", New List(Of JsonObject)}}
+    Private ReadOnly Plain As New System.Text.Json.JsonSerializerOptions With {.Encoder = System.Text.Encodings.Web.JavaScriptEncoder.UnsafeRelaxedJsonEscaping}
     Private db As String, nextPaid As Boolean, lastID As Integer = 1000
 
     Public Sub Start(port As Integer, dbPath As String)
         db = dbPath
-        Dim l As New HttpListener()
-        l.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        Dim l As New TcpListener(IPAddress.Loopback, port)
         l.Start()
         Dim t As New Thread(Sub()
                                 Do
-                                    Dim c = l.GetContext()
-                                    Try
-                                        Serve(c)
-                                    Catch ex As Exception
-                                        Console.WriteLine("HTTP error: " & ex.Message)
-                                        c.Response.Abort()
-                                    End Try
+                                    Dim cl = l.AcceptTcpClient()
+                                    ThreadPool.QueueUserWorkItem(Sub(o) Talk(cl))
                                 Loop
                             End Sub) With {.IsBackground = True}
         t.Start()
     End Sub
 
-    Private Sub Serve(c As HttpListenerContext)
-        Dim rq = c.Request, path = rq.Url.AbsolutePath, auth = rq.Headers("Authorization")
-        Dim body = New StreamReader(rq.InputStream, Encoding.UTF8).ReadToEnd()
-        Dim status = 200, type = "application/json", answer As String, rec As JsonObject = Nothing
-        Select Case rq.HttpMethod & " " & path
+    ' A minimal HTTP/1.1 server: keep-alive, Expect: 100-continue and Content-Length bodies.
+    Private Sub Talk(cl As TcpClient)
+        cl.ReceiveTimeout = 60000
+        Using cl
+            Try
+                Dim s As New BufferedStream(cl.GetStream())
+                Do
+                    Dim head As New StringBuilder, b As Integer
+                    Do Until head.ToString().EndsWith(vbCrLf & vbCrLf) AndAlso head.ToString().Trim() <> ""
+                        b = s.ReadByte()
+                        If b < 0 Then Exit Sub
+                        head.Append(ChrW(b))
+                    Loop
+                    Dim lines = head.ToString().Trim().Split(vbCrLf), req = lines(0).Split(" "c)
+                    Dim h As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                    For Each ln In lines.Skip(1)
+                        If ln.Contains(":") Then h(ln.Substring(0, ln.IndexOf(":")).Trim()) = ln.Substring(ln.IndexOf(":") + 1).Trim()
+                    Next
+                    If h.GetValueOrDefault("Expect") = "100-continue" Then Send(s, Encoding.ASCII.GetBytes("HTTP/1.1 100 Continue" & vbCrLf & vbCrLf))
+                    Dim body(CInt(Val(h.GetValueOrDefault("Content-Length"))) - 1) As Byte, got = 0
+                    Do While got < body.Length
+                        b = s.Read(body, got, body.Length - got)
+                        If b <= 0 Then Exit Sub
+                        got += b
+                    Loop
+                    Dim status = 200, type = "application/json", answer As String
+                    Try
+                        answer = Serve(req(0), req(1), h, Encoding.UTF8.GetString(body), status, type)
+                    Catch ex As Exception
+                        status = 500
+                        answer = Errors(ex.Message)
+                    End Try
+                    Console.WriteLine("HTTP " & req(0) & " " & req(1) & " -> " & status)
+                    Dim bytes = Encoding.UTF8.GetBytes(answer)
+                    Send(s, Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & CType(status, HttpStatusCode).ToString() & vbCrLf &
+                        "Content-Type: " & type & vbCrLf & "Content-Length: " & bytes.Length & vbCrLf & vbCrLf).Concat(bytes).ToArray())
+                    If h.GetValueOrDefault("Connection", "").ToLower() = "close" Then Exit Do
+                Loop
+            Catch ex As IOException
+            End Try
+        End Using
+    End Sub
+
+    Private Sub Send(s As Stream, bytes As Byte())
+        s.Write(bytes, 0, bytes.Length)
+        s.Flush()
+    End Sub
+
+    Private Function Serve(method As String, target As String, h As Dictionary(Of String, String), body As String, ByRef status As Integer, ByRef type As String) As String
+        Dim path = target.Split("?"c)(0), query = target.Substring(path.Length).TrimStart("?"c)
+        Dim auth = h.GetValueOrDefault("Authorization"), answer As String, rec As JsonObject = Nothing
+        Select Case method & " " & path
             Case "POST /api/v1/notifications"
                 Dim n As JsonObject = Nothing
                 Try
@@ -91,7 +134,7 @@ Public Module HttpHosts
                 End If
 
             Case "GET /api-adv.php"
-                Dim q = Form(rq.Url.Query.TrimStart("?"c))
+                Dim q = Form(query)
                 type = "text/plain"
                 If Text(q, "username") = "" OrElse Text(q, "password") = "" Then
                     answer = "ERROR: Username or password is incorrect"
@@ -151,33 +194,27 @@ Public Module HttpHosts
 
             Case "POST /DalviVia_WS.asmx"
                 type = "text/xml; charset=utf-8"
-                answer = Soap(body, rq.Headers("SOAPAction"), status)
+                answer = Soap(body, h.GetValueOrDefault("SOAPAction"), status)
 
             Case Else
-                If rq.HttpMethod = "GET" AndAlso path.StartsWith("/_records/") AndAlso Records.ContainsKey(path.Substring(10)) Then
+                If method = "GET" AndAlso path.StartsWith("/_records/") AndAlso Records.ContainsKey(path.Substring(10)) Then
                     SyncLock Records
-                        answer = "[" & String.Join(",", Records(path.Substring(10)).Select(Function(x) x.ToJsonString())) & "]"
+                        answer = "[" & String.Join(",", Records(path.Substring(10)).Select(Function(x) x.ToJsonString(Plain))) & "]"
                     End SyncLock
                 Else
                     status = 404
-                    answer = Errors("Not found: " & rq.HttpMethod & " " & path)
+                    answer = Errors("Not found: " & method & " " & path)
                 End If
         End Select
         If rec IsNot Nothing Then Keep(If(path = "/vpcdps", "gateway", If(path.Contains("sms"), "wholesalesms", "push")), rec)
-        Console.WriteLine("HTTP " & rq.HttpMethod & " " & rq.Url.PathAndQuery & " -> " & status)
-        Dim bytes = Encoding.UTF8.GetBytes(answer)
-        c.Response.StatusCode = status
-        c.Response.ContentType = type
-        c.Response.ContentLength64 = bytes.Length
-        c.Response.OutputStream.Write(bytes, 0, bytes.Length)
-        c.Response.Close()
-    End Sub
+        Return answer
+    End Function
 
     Private Sub Keep(kind As String, r As JsonObject)
         SyncLock Records
             Records(kind).Add(r)
         End SyncLock
-        Console.WriteLine("  " & kind & " " & r.ToJsonString())
+        Console.WriteLine("  " & kind & " " & r.ToJsonString(Plain))
     End Sub
 
     Private Function Form(s As String) As JsonObject

@@ -3,12 +3,11 @@
 ' CHARINDEX, string +, ...), and creates the database from the T-SQL schema.
 Imports System.Globalization
 Imports System.IO
-Imports System.Text
 Imports System.Text.RegularExpressions
 Imports Microsoft.Data.Sqlite
 
 Public Class Tk
-    Public K As Char, T As String ' K: w word, q [quoted], s 'string', n number, v @var, p punctuation
+    Public K As Char, T As String, P As Integer, E As Integer ' K: w word, q [quoted], s 'string', n number, v @var, p punctuation; P..E: place in the batch
     Sub New(k As Char, t As String)
         Me.K = k : Me.T = t
     End Sub
@@ -25,8 +24,8 @@ Public Class TSql
     Shared ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Public Const DateFmt = "yyyy-MM-dd HH:mm:ss.fff"
     Const NowSql = "strftime('%Y-%m-%d %H:%M:%f', 'now'"
-    Public Db As SqliteConnection, Id As Integer
-    Public Vars As New Dictionary(Of String, Object)
+    Public Db As SqliteConnection, Id As Integer, Src As String
+    Public Vars As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
     ' Opens dbPath, creating it from the T-SQL schema when the file is new.
     Public Shared Sub Init(dbPath As String, schemaPath As String)
@@ -34,8 +33,8 @@ Public Class TSql
         ConnStr = New SqliteConnectionStringBuilder With {.DataSource = dbPath, .DefaultTimeout = 30}.ToString
         Dim b As New TSql(0)
         If isNew AndAlso File.Exists(schemaPath) Then
-            Dim text = Regex.Replace(File.ReadAllText(schemaPath), "(?im)^\s*GO\s*$", ";")
-            For Each st In SplitStmts(Tokens(text))
+            b.Src = Regex.Replace(File.ReadAllText(schemaPath), "(?im)^\s*GO\s*$", ";")
+            For Each st In SplitStmts(Tokens(b.Src))
                 b.RunStmt(st, New StmtResult)
             Next
         ElseIf isNew Then
@@ -59,6 +58,7 @@ Public Class TSql
         Db.CreateFunction(Of Object, Object, Object, Object)("dateadd", AddressOf DateAddF)
         Db.CreateFunction(Of Object, Object, Object, Object)("charindex", AddressOf CharIndexF)
         Db.CreateFunction(Of Object, Object)("fmt0", AddressOf Fmt0)
+        Db.CreateFunction(Of Object)("many", AddressOf Many)
     End Sub
 
     ' ---- SQLite functions for what SQLite lacks ----
@@ -106,9 +106,9 @@ Public Class TSql
 
     ' ---- Tokens and statements ----
     Shared Function Tokens(sql As String) As List(Of Tk)
-        sql = Regex.Replace(sql, "\{\s*fn\s+([^{}]*)\}", "$1")
         Dim r As New List(Of Tk), i = 0, n = sql.Length
         While i < n
+            Dim i0 = i, cnt = r.Count
             Dim c = sql(i), j = i + 1, nx = If(j < n, sql(j), " "c)
             If Char.IsWhiteSpace(c) Then
             ElseIf c = "-"c AndAlso nx = "-"c Then
@@ -143,6 +143,7 @@ Public Class TSql
                 If {"<>", "<=", ">=", "!=", "||"}.Contains(c & nx) Then j += 1
                 r.Add(New Tk("p"c, sql.Substring(i, j - i)))
             End If
+            If r.Count > cnt Then r(cnt).P = i0 : r(cnt).E = j
             i = j
         End While
         Return r
@@ -201,7 +202,7 @@ Public Class TSql
         Dim o As New List(Of String), s As New List(Of Boolean), limit = "", i = a
         While i < b
             Dim t = tk(i), u = Up(t), x = t.T, st = False
-            If u = "DBO" AndAlso i + 1 < b AndAlso tk(i + 1).T = "." Then i += 2 : Continue While
+            If t.T.ToUpperInvariant = "DBO" AndAlso t.K <> "s"c AndAlso i + 1 < b AndAlso tk(i + 1).T = "." Then i += 2 : Continue While
             If u = "TOP" AndAlso i > a AndAlso {"SELECT", "DISTINCT", "ALL"}.Contains(Up(tk(i - 1))) Then
                 If tk(i + 1).T = "(" Then
                     Dim e = Close(tk, i + 1, b)
@@ -211,18 +212,18 @@ Public Class TSql
                 End If
                 Continue While
             End If
-            If t.K = "w"c AndAlso i + 1 < b AndAlso tk(i + 1).T = "(" Then
+            If t.K = "w"c AndAlso i + 2 < b AndAlso tk(i + 1).T = "(" AndAlso Up(tk(i + 2)) <> "SELECT" Then
                 Dim e = Close(tk, i + 1, b)
-                x = Fn(u, tk, Parts(tk, i + 2, e), st) : i = e
+                x = Fn(t.T, tk, Parts(tk, i + 2, e), st) : i = e
             ElseIf t.T = "(" AndAlso t.K = "p"c Then
                 Dim e = Close(tk, i, b)
-                x = "(" & Tr(tk, i + 1, e, st) & ")" : i = e
+                x = "(" & Subquery(tk, i + 1, e, If(i > a, Up(tk(i - 1)), ""), st) & ")" : i = e
             ElseIf t.K = "s"c Then
                 x = x.Substring(x.IndexOf("'"c)) : st = True
             ElseIf t.K = "q"c Then
                 x = """" & x.Replace("""", """""") & """" : st = TextCols.Contains(t.T)
             ElseIf t.K = "v"c Then
-                If u.ToUpperInvariant = "@@IDENTITY" Then x = "last_insert_rowid()"
+                x = If(u.ToUpperInvariant = "@@IDENTITY", "last_insert_rowid()", x.ToLowerInvariant)
                 st = Vars.ContainsKey(x) AndAlso TypeOf Vars(x) Is String
             ElseIf u = "CURRENT_TIMESTAMP" Then
                 x = NowSql & ", 'localtime')"
@@ -238,7 +239,28 @@ Public Class TSql
         Return String.Join(" ", o) & If(limit = "", "", " LIMIT " & limit)
     End Function
 
-    Function Fn(u As String, tk As List(Of Tk), rg As List(Of Integer()), ByRef st As Boolean) As String
+    ' A scalar sub-query that returns more than one row fails, as in SQL Server.
+    Function Subquery(tk As List(Of Tk), a As Integer, b As Integer, prev As String, ByRef st As Boolean) As String
+        Dim f = -1, d = 0
+        If a < b AndAlso Up(tk(a)) = "SELECT" AndAlso Not {"IN", "EXISTS", "FROM", "JOIN"}.Contains(prev) Then
+            For j = a + 1 To b - 1
+                Dim u = Up(tk(j))
+                If u = "(" Then d += 1
+                If u = ")" Then d -= 1
+                If d = 0 AndAlso u = "FROM" AndAlso f < 0 Then f = j
+                If (d = 0 AndAlso {"TOP", "DISTINCT", "GROUP", "ORDER", "UNION", ","}.Contains(u)) OrElse (f < 0 AndAlso {"COUNT", "SUM", "MIN", "MAX", "AVG"}.Contains(u)) Then Return Tr(tk, a, b, st)
+            Next
+        End If
+        If f < 0 Then Return Tr(tk, a, b, st)
+        Return "SELECT CASE WHEN count(*) > 1 THEN many() ELSE " & Tr(tk, a + 1, f, st) & " END " & Tr(tk, f, b, Nothing)
+    End Function
+
+    Shared Function Many() As Object
+        Throw New Exception("Subquery returned more than 1 value. This is not permitted when the subquery follows =, !=, <, <= , >, >= or when the subquery is used as an expression.")
+    End Function
+
+    Function Fn(name As String, tk As List(Of Tk), rg As List(Of Integer()), ByRef st As Boolean) As String
+        Dim u = name.ToUpperInvariant
         If u = "CAST" Then ' CAST(x AS type)
             Dim a = rg(0)(0), k = a, d = 0
             Do Until k >= rg(0)(1) OrElse (d = 0 AndAlso Up(tk(k)) = "AS")
@@ -267,8 +289,8 @@ Public Class TSql
             Case "SCOPE_IDENTITY", "IDENT_CURRENT" : Return "last_insert_rowid()"
             Case "UPPER", "LOWER", "LTRIM", "RTRIM", "REPLACE" : st = True
         End Select
-        If n = 1 AndAlso v(0).ToUpperInvariant = "MAX" Then Return tk(rg(0)(0) - 2).T ' nvarchar(max) in a schema
-        Return tk(rg(0)(0) - 2).T & "(" & all & ")"
+        If n = 1 AndAlso v(0).ToUpperInvariant = "MAX" Then Return name ' nvarchar(max) in a schema
+        Return name & "(" & all & ")"
     End Function
 
     Shared Function Conv(type As String, x As String, style As String, ByRef st As Boolean) As String
@@ -308,7 +330,7 @@ Public Class TSql
                 k = b
             End If
             Dim c = Tr(tk, a, k, Nothing)
-            If TextCols.Count = 0 AndAlso Regex.IsMatch(tk(a + 1).T, "(?i)char|text") Then c &= " COLLATE NOCASE"
+            If Regex.IsMatch(tk(a + 1).T, "(?i)char|text") Then c &= " COLLATE NOCASE"
             If k < b Then c &= " DEFAULT (" & Tr(tk, k + 1, e, Nothing) & ") " & Tr(tk, e, b, Nothing)
             cols.Add(Regex.Replace(c, "(?i)\b(NON)?CLUSTERED\b", ""))
         Next
@@ -320,7 +342,8 @@ Public Class TSql
         Dim c = Db.CreateCommand()
         c.CommandText = sql
         For Each kv In Vars
-            If sql.Contains(kv.Key) Then c.Parameters.AddWithValue(kv.Key, kv.Value)
+            Dim k = kv.Key.ToLowerInvariant
+            If sql.Contains(k) Then c.Parameters.AddWithValue(k, kv.Value)
         Next
         Return c
     End Function
@@ -336,7 +359,8 @@ Public Class TSql
     Public Function Run(sql As String) As List(Of StmtResult)
         Dim res As New List(Of StmtResult)
         Try
-            For Each st In SplitStmts(Tokens(sql))
+            Src = Regex.Replace(sql, "\{\s*fn\s+([^{}]*)\}", "$1")
+            For Each st In SplitStmts(Tokens(Src))
                 Dim r As New StmtResult
                 res.Add(r)
                 If Not RunStmt(st, r) Then Exit For
@@ -349,7 +373,7 @@ Public Class TSql
     End Function
 
     Function RunStmt(st As List(Of Tk), r As StmtResult) As Boolean
-        Dim txt = String.Join(" ", st.Select(Function(t) If(t.K = "q"c, "[" & t.T & "]", t.T)))
+        Dim txt = Regex.Replace(Src.Substring(st(0).P, st.Last.E - st(0).P), "\s+", " ")
         Console.WriteLine("[" & Id & "] " & If(txt.Length > 300, txt.Substring(0, 300) & "...", txt))
         Try
             Dim u = Up(st(0))
