@@ -15,7 +15,7 @@ Partial Public Class frmPopups
 
             End If
 
-        ElseIf checkForErrors() = 2 Then
+        Else
 
             MetroFramework.MetroMessageBox.Show(Me, "There was an error with your input. Please enter text and numbers in the boxes then try again.", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
 

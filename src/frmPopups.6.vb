@@ -1458,56 +1458,56 @@ Partial Public Class frmPopups
         If list1.Count > 0 Then
             If t_type_1.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type 1", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             ElseIf t_typeLong_1.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type Description 1", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             Else
                 If t_min_1.SelectedIndex = 2 And t_max_1.SelectedIndex = 0 Then
                     MetroMessageBox.Show(Me, "Maximum for option 1 has to be 2 or 100 (not 1).", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                    iError = 1
+                    iError = 2
                 End If
             End If
         End If
         If list2.Count > 0 Then
             If t_type_2.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type 2", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             ElseIf t_typeLong_2.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type Description 2", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             Else
                 If t_min_2.SelectedIndex = 2 And t_max_2.SelectedIndex = 0 Then
                     MetroMessageBox.Show(Me, "Maximum for option 2 has to be 2 or 100 (not 1).", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                    iError = 1
+                    iError = 2
                 End If
             End If
         End If
         If list3.Count > 0 Then
             If t_type_3.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type 3", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             ElseIf t_typeLong_3.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type Description 3", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             Else
                 If t_min_3.SelectedIndex = 2 And t_max_3.SelectedIndex = 0 Then
                     MetroMessageBox.Show(Me, "Maximum for option 3 has to be 2 or 100 (not 1).", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                    iError = 1
+                    iError = 2
                 End If
             End If
         End If
         If list4.Count > 0 Then
             If t_type_4.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type 4", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             ElseIf t_typeLong_4.Text.Trim = "" Then
                 MetroMessageBox.Show(Me, "Please enter Type Description 4", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                iError = 1
+                iError = 2
             Else
                 If t_min_4.SelectedIndex = 2 And t_max_4.SelectedIndex = 0 Then
                     MetroMessageBox.Show(Me, "Maximum for option 4 has to be 2 or 100 (not 1).", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
-                    iError = 1
+                    iError = 2
                 End If
             End If
         End If

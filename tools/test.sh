@@ -2,6 +2,7 @@
 # Builds PrinoRa and its tests, starts the stand-in hosts on a fresh database, runs the tests
 # under Mono and Xvfb, and ends with the line "N passed, N failed".
 cd "$(dirname "$0")/.."
+exec 9>/tmp/prinora-test.lock && flock 9
 bash tools/setup.sh || exit 1
 dotnet build -v q -nologo tests/PrinoRa.Tests/PrinoRa.Tests.vbproj >/dev/null || exit 1
 # A fresh database, with hosts of its own.

@@ -104,6 +104,10 @@ Namespace Controls
         Inherits ComboBox
         Public Property PromptText As String = ""
         Public Property UseSelectable As Boolean
+        ' Like the real control: a pick list only, no typed text (typed text leaves SelectedIndex -1).
+        Public Sub New()
+            DropDownStyle = ComboBoxStyle.DropDownList
+        End Sub
     End Class
 
     Public Class MetroButton

@@ -6,6 +6,7 @@ Imports System.Threading
 Public Module Ui
     Private marshal As Control
     Private ReadOnly answers As New Queue(Of DialogResult)
+    Private ReadOnly files As New Queue(Of String)
     ''' <summary>The text of every box shown since the last Reset, caption first.</summary>
     Public ReadOnly Boxes As New List(Of String)
 
@@ -14,12 +15,18 @@ Public Module Ui
         If marshal Is Nothing Then StartThread()
         Boxes.Clear()
         answers.Clear()
+        files.Clear()
         marshal.Invoke(body)
     End Sub
 
     ''' <summary>The next box is answered with this button; unqueued boxes get OK or Yes.</summary>
     Public Sub Answer(result As DialogResult)
         answers.Enqueue(result)
+    End Sub
+
+    ''' <summary>The next file dialog gets this path and Open; with none queued it is cancelled.</summary>
+    Public Sub ChooseFile(path As String)
+        files.Enqueue(path)
     End Sub
 
     ''' <summary>A form's control (or component) by its name, Friend or Private.</summary>
@@ -47,6 +54,7 @@ Public Module Ui
 
     Private Sub AnswerBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then AnswerFileDialog(f) : Continue For
             If Not f.GetType().Name.EndsWith("MessageBoxForm") OrElse Not f.Visible Then Continue For
             Boxes.Add(f.Text & ": " & BoxText(f))
             Dim result = If(answers.Count > 0, answers.Dequeue(), DialogResult.None)
@@ -55,6 +63,16 @@ Public Module Ui
             End If
             f.DialogResult = result
         Next
+    End Sub
+
+    ' Mono's file dialog is a modal form owned by the FileDialog: the path goes in its file-name
+    ' box and its Open button is clicked.
+    Private Sub AnswerFileDialog(f As Form)
+        Const flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim dialog = f.GetType().GetField("owner", flags).GetValue(f)
+        If files.Count = 0 OrElse Not TypeOf dialog Is FileDialog Then f.DialogResult = DialogResult.Cancel : Return
+        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = files.Dequeue()
+        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
     End Sub
 
     Private Function BoxText(f As Form) As String
