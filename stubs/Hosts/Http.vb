@@ -34,44 +34,44 @@ Public Module HttpHosts
         t.Start()
     End Sub
 
-    ' A minimal HTTP/1.1 server: keep-alive, Expect: 100-continue and Content-Length bodies.
+    ' A minimal HTTP/1.1 server: one request a connection, Expect: 100-continue and Content-Length
+    ' bodies. Mono's client keeps a kept-alive connection busy until the program closes the
+    ' response, which doSendWholesaleSMS never does, so every answer closes its connection.
     Private Sub Talk(cl As TcpClient)
         cl.ReceiveTimeout = 60000
         Using cl
             Try
-                Dim s As New BufferedStream(cl.GetStream())
-                Do
-                    Dim head As New StringBuilder, b As Integer
-                    Do Until head.ToString().EndsWith(vbCrLf & vbCrLf) AndAlso head.ToString().Trim() <> ""
-                        b = s.ReadByte()
-                        If b < 0 Then Exit Sub
-                        head.Append(ChrW(b))
-                    Loop
-                    Dim lines = head.ToString().Trim().Split(vbCrLf), req = lines(0).Split(" "c)
-                    Dim h As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-                    For Each ln In lines.Skip(1)
-                        If ln.Contains(":") Then h(ln.Substring(0, ln.IndexOf(":")).Trim()) = ln.Substring(ln.IndexOf(":") + 1).Trim()
-                    Next
-                    If h.GetValueOrDefault("Expect") = "100-continue" Then Send(s, Encoding.ASCII.GetBytes("HTTP/1.1 100 Continue" & vbCrLf & vbCrLf))
-                    Dim body(CInt(Val(h.GetValueOrDefault("Content-Length"))) - 1) As Byte, got = 0
-                    Do While got < body.Length
-                        b = s.Read(body, got, body.Length - got)
-                        If b <= 0 Then Exit Sub
-                        got += b
-                    Loop
-                    Dim status = 200, type = "application/json", answer As String
-                    Try
-                        answer = Serve(req(0), req(1), h, Encoding.UTF8.GetString(body), status, type)
-                    Catch ex As Exception
-                        status = 500
-                        answer = Errors(ex.Message)
-                    End Try
-                    Console.WriteLine("HTTP " & req(0) & " " & req(1) & " -> " & status)
-                    Dim bytes = Encoding.UTF8.GetBytes(answer)
-                    Send(s, Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & CType(status, HttpStatusCode).ToString() & vbCrLf &
-                        "Content-Type: " & type & vbCrLf & "Content-Length: " & bytes.Length & vbCrLf & vbCrLf).Concat(bytes).ToArray())
-                    If h.GetValueOrDefault("Connection", "").ToLower() = "close" Then Exit Do
+                ' Reads go through the buffer, writes straight to the socket's stream.
+                Dim s As New BufferedStream(cl.GetStream()), w = cl.GetStream()
+                Dim head As New StringBuilder, b As Integer
+                Do Until head.ToString().EndsWith(vbCrLf & vbCrLf) AndAlso head.ToString().Trim() <> ""
+                    b = s.ReadByte()
+                    If b < 0 Then Exit Sub
+                    head.Append(ChrW(b))
                 Loop
+                Dim lines = head.ToString().Trim().Split(vbCrLf), req = lines(0).Split(" "c)
+                Dim h As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                For Each ln In lines.Skip(1)
+                    If ln.Contains(":") Then h(ln.Substring(0, ln.IndexOf(":")).Trim()) = ln.Substring(ln.IndexOf(":") + 1).Trim()
+                Next
+                If h.GetValueOrDefault("Expect", "").ToLower() = "100-continue" Then Send(w, Encoding.ASCII.GetBytes("HTTP/1.1 100 Continue" & vbCrLf & vbCrLf))
+                Dim body(CInt(Val(h.GetValueOrDefault("Content-Length"))) - 1) As Byte, got = 0
+                Do While got < body.Length
+                    b = s.Read(body, got, body.Length - got)
+                    If b <= 0 Then Exit Sub
+                    got += b
+                Loop
+                Dim status = 200, type = "application/json", answer As String
+                Try
+                    answer = Serve(req(0), req(1), h, Encoding.UTF8.GetString(body), status, type)
+                Catch ex As Exception
+                    status = 500
+                    answer = Errors(ex.Message)
+                End Try
+                Console.WriteLine("HTTP " & req(0) & " " & req(1) & " -> " & status)
+                Dim bytes = Encoding.UTF8.GetBytes(answer)
+                Send(w, Encoding.ASCII.GetBytes("HTTP/1.1 " & status & " " & CType(status, HttpStatusCode).ToString() & vbCrLf &
+                    "Content-Type: " & type & vbCrLf & "Content-Length: " & bytes.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf).Concat(bytes).ToArray())
             Catch ex As IOException
             End Try
         End Using
@@ -258,10 +258,9 @@ Public Module HttpHosts
     End Function
 
     Private Function Soap(body As String, action As String, ByRef status As Integer) As String
-        Dim x As XElement, id As Integer, op As XElement = Nothing
+        Dim id As Integer, op As XElement = Nothing, lines As List(Of String)
         Try
-            x = XElement.Parse(body)
-            op = x.<soap:Body>.Elements().First()
+            op = XElement.Parse(body).<soap:Body>.Elements().First()
         Catch
         End Try
         status = 500
@@ -269,7 +268,11 @@ Public Module HttpHosts
             Return Fault("soap:Client", "Server did not recognize the value of HTTP Header SOAPAction: " & action & ".")
         End If
         If Not Integer.TryParse(op.<d:t_orderID>.Value, id) Then Return Fault("soap:Client", "t_orderID is missing or not a number.")
-        Dim lines = PrintOrder(id)
+        Try
+            lines = PrintOrder(id)
+        Catch ex As Exception
+            Return Fault("soap:Server", ex.Message)
+        End Try
         If lines Is Nothing Then Return Fault("soap:Server", "Order " & id & " was not found.")
         status = 200
         Return "<?xml version=""1.0"" encoding=""utf-8""?>" &

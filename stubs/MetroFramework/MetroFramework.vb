@@ -73,6 +73,11 @@ End Class
 Namespace Forms
     Public Class MetroForm
         Inherits Form
+        ' The form keeps a 60-pixel header above what docks in it: the designers place controls
+        ' there (the store list and Logout at y = 28) beside a tab control docked to fill.
+        Public Sub New()
+            Padding = New Padding(20, 60, 20, 20)
+        End Sub
     End Class
 End Namespace
 
@@ -104,7 +109,7 @@ Namespace Controls
         Inherits ComboBox
         Public Property PromptText As String = ""
         Public Property UseSelectable As Boolean
-        ' Like the real control: a pick list only, no typed text (typed text leaves SelectedIndex -1).
+        ' A pick list only: the forms read SelectedIndex, which typed text would leave at -1.
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
         End Sub

@@ -1,4 +1,5 @@
-' Job 1 (start), job 2 (log in), job 3 (switch store), job 4 (orders), job 15 (back to login).
+' Job 1 (start), job 2 (log in), job 3 (switch store), job 4 (orders), job 15 (back to login) and
+' job 17 (region clock offsets).
 Public Class StartTests
 
     <Fact>
@@ -113,5 +114,25 @@ Public Class StartTests
                    Assert.False(Ui.Ctl(Of ComboBox)(f, "cboStores").Visible)
                    f.Close()
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFailingOrdersQueryLeavesTheGridAsItWas()
+        Ui.Run(Sub()
+                   ' Two payment rows for one order make the payment sub-query fail on the server.
+                   Db.Exec("insert into orders (t_storeID, t_date, t_total) values (31501, @p0, 8)", Now)
+                   Db.Exec("insert into orderPayment (t_orderID, t_card) values ((select max(t_orderID) from orders), 'ACCT'), ((select max(t_orderID) from orders), 'LOYA')")
+                   Dim f = Screen.LoggedIn(31501)
+                   Assert.Null(Ui.Ctl(Of DataGridView)(f, "grdOrders").DataSource)
+                   Assert.Equal({"metroTabPage8", "metroTabPage6", "metroTabPage2", "metroTabPage3", "metroTabPage4", "metroTabPage7", "metroTabPage9"}, Screen.Pages(f))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RegionOffsetsOutsideTheListedWindows()
+        ' The summer windows end in 2020, so today every region has its standard offset.
+        Dim offsets = {"syd", "victoria", "sa", "northernT", "qld", "wa", "alb", "nov", "flo", "ontario", "cal", "mdt", "cdt", "uk", "germany", "leb", "israel", "saudi", "uae", "egypt", "nowhere"}.Select(Function(z) PrinoRa.CommonPrinoRa.mainFunctions.getHoursForClockins(z)).ToArray()
+        Assert.Equal({11.0, 11.0, 9.5, 9.5, 10.0, 8.0, -7.0, -4.0, -5.0, -5.0, -8.0, -7.0, -6.0, 0.0, 1.0, 2.0, 2.0, 3.0, 4.0, 2.0, 11.0}, offsets)
     End Sub
 End Class
