@@ -8,11 +8,12 @@ dotnet build -v q -nologo tests/PrinoRa.Tests/PrinoRa.Tests.vbproj >/dev/null ||
 # A fresh database, with hosts of its own.
 for pid in data/*-hosts.pid; do [ -f "$pid" ] && kill "$(cat "$pid")" 2>/dev/null; rm -f "$pid"; done
 sleep 0.5
-rm -f data/test.db
+rm -f data/test.db data/test-results.xml
 bash tools/hosts.sh data/test.db || exit 1
 out=tests/PrinoRa.Tests/bin/Debug/net48
+packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
-  mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+  mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   $out/PrinoRa.Tests.dll -parallel none -noshadow -xml data/test-results.xml "$@"
 kill "$(cat data/test-hosts.pid)" 2>/dev/null
 passed=$(grep -o 'passed="[0-9]*"' data/test-results.xml | head -1 | tr -dc 0-9)
