@@ -96,9 +96,9 @@ Public Class PopupTests
                    Assert.True(p.IsDisposed)
                    Assert.Empty(Ui.Boxes)
                    Assert.Equal("Size|Pick Size|0|1;Sauce|Pick a sauce|1|100",
-                                Db.Scalar("select group_concat(t_type || '|' || t_typeDesc || '|' || t_min || '|' || t_max, ';') from productTypes where t_productID = @p0 and t_type <> ''", id))
-                   Assert.Equal("Size Regular 0;Size Large 400;Size Family 750;Sauce Pesto 0",
-                                Db.Scalar("select group_concat(t.t_type || ' ' || d.t_name || ' ' || cast(d.t_price * 100 as int), ';') from productTypeDetails d, productTypes t where d.t_productTypeID = t.ID and t.t_productID = @p0", id))
+                                Db.Rows("select t_type, t_typeDesc, t_min, t_max from productTypes where t_productID = @p0 and t_type <> '' order by ID", id))
+                   Assert.Equal("Size|Regular|0;Size|Large|4;Size|Family|7.5;Sauce|Pesto|0",
+                                Db.Rows("select t.t_type, d.t_name, d.t_price from productTypeDetails d, productTypes t where d.t_productTypeID = t.ID and t.t_productID = @p0 order by d.ID", id))
                    main.Close()
                End Sub)
     End Sub
