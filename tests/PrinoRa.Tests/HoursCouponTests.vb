@@ -15,10 +15,6 @@ Public Class HoursCouponTests
         Return CStr(Db.Scalar("select cast(t_pickupFromHour as varchar) + ':' + cast(t_pickupFromMinute as varchar) + '-' + cast(t_pickupToHour as varchar) + ':' + cast(t_pickupToMinute as varchar) + ' ' + cast(t_deliveryFromHour as varchar) + ':' + cast(t_deliveryFromMinute as varchar) + '-' + cast(t_deliveryToHour as varchar) + ':' + cast(t_deliveryToMinute as varchar) from storeHours where t_storeID = @p0 and t_day = @p1", store, day))
     End Function
 
-    Friend Shared Sub Tab(f As PrinoRa.frmMain, page As String)
-        Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = Ui.Ctl(Of TabPage)(f, page)
-    End Sub
-
     Private Shared Function Box(f As PrinoRa.frmMain, name As String, day As Integer) As ComboBox
         Return Ui.Ctl(Of ComboBox)(f, "cbo" & name & day)
     End Function
@@ -28,7 +24,7 @@ Public Class HoursCouponTests
         Ui.Run(Sub()
                    PutHours(32001, {800, 1730, 1130, 2100}, {900, 1730, 1130, 2100}, {1000, 1730, 1130, 2100}, {1100, 1730, 1130, 2100}, {1200, 1730, 1130, 2100}, {1300, 1730, 1130, 2100}, {1400, 1730, 1130, 2100})
                    Dim f = Screen.LoggedIn(32001)
-                   Tab(f, "metroTabPage6")
+                   Screen.Tab(f, "metroTabPage6")
                    For d = 0 To 6
                        Assert.Equal({16 + 2 * d, 35, 23, 42}, {Box(f, "PickStart", d).SelectedIndex, Box(f, "PickFinish", d).SelectedIndex, Box(f, "DelStart", d).SelectedIndex, Box(f, "DelFinish", d).SelectedIndex})
                    Next
@@ -48,7 +44,7 @@ Public Class HoursCouponTests
         Ui.Run(Sub()
                    PutHours(32002, {900, 1700, 900, 1700})
                    Dim f = Screen.LoggedIn(32002)
-                   Tab(f, "metroTabPage6")
+                   Screen.Tab(f, "metroTabPage6")
                    Box(f, "PickStart", 0).SelectedIndex = 20
                    Box(f, "DelFinish", 2).SelectedIndex = 18
                    f.btnSaveHours.PerformClick()
@@ -65,7 +61,7 @@ Public Class HoursCouponTests
         Ui.Run(Sub()
                    PutHours(32003, {30, 1200, 1230, 2330}, {0, 0, 0, 2400}, {0, 0, 0, 0})
                    Dim f = Screen.LoggedIn(32003)
-                   Tab(f, "metroTabPage6")
+                   Screen.Tab(f, "metroTabPage6")
                    Assert.Equal({"12:30am", "12:00pm", "12:30pm", "11:30pm", "closed", "12:00am"}, {Box(f, "PickStart", 0).Text, Box(f, "PickFinish", 0).Text, Box(f, "DelStart", 0).Text, Box(f, "DelFinish", 0).Text, Box(f, "PickStart", 1).Text, Box(f, "DelFinish", 1).Text})
                    Assert.Equal({1, 24, 25, 47, 48}, {Box(f, "PickStart", 0).SelectedIndex, Box(f, "PickFinish", 0).SelectedIndex, Box(f, "DelStart", 0).SelectedIndex, Box(f, "DelFinish", 0).SelectedIndex, Box(f, "DelFinish", 1).SelectedIndex})
                    f.btnSaveHours.PerformClick()
@@ -76,7 +72,7 @@ Public Class HoursCouponTests
 
     ' Fills the coupon tab and clicks Create: kind 1 free delivery, 2 percentage, 3 fixed value.
     Private Shared Sub Create(f As PrinoRa.frmMain, name As String, kind As Integer, value As String, expiry As Integer)
-        Tab(f, "metroTabPage9")
+        Screen.Tab(f, "metroTabPage9")
         f.t_coupon.Text = name
         Ui.Ctl(Of RadioButton)(f, "RadioButton" & kind).Checked = True
         f.couponPercentage.Text = If(kind = 2, value, "")

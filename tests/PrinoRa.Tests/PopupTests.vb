@@ -19,7 +19,7 @@ Public Class PopupTests
     ''' <summary>Logs in, loads the product the way a user does and clicks btnPopups.</summary>
     Private Function Popup(store As Integer, product As Integer) As PrinoRa.frmPopups
         main = Screen.LoggedIn(store)
-        Ui.Ctl(Of TabControl)(main, "metroTabControl").SelectedTab = Ui.Ctl(Of TabPage)(main, "metroTabPage2")
+        Screen.Tab(main, "metroTabPage2")
         Ui.Ctl(Of Button)(main, "btnCategory").PerformClick()
         Dim products = Ui.Ctl(Of ComboBox)(main, "cboProducts")
         products.SelectedItem = products.Items.Cast(Of String).First(Function(p) p.StartsWith(product & "-"))

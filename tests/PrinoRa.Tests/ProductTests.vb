@@ -13,7 +13,7 @@ Public Class ProductTests
 
     ' Lists the first category's products on the Edit Products tab and loads the given one.
     Private Shared Sub Open(f As PrinoRa.frmMain, id As Integer)
-        HoursCouponTests.Tab(f, "metroTabPage2")
+        Screen.Tab(f, "metroTabPage2")
         Ui.Ctl(Of Button)(f, "btnCategory").PerformClick()
         Dim products = Ui.Ctl(Of ComboBox)(f, "cboProducts")
         products.SelectedIndex = products.Items.Cast(Of String).ToList().FindIndex(Function(p) p.StartsWith(id & "-"))
@@ -98,7 +98,7 @@ Public Class ProductTests
                    Dim sides = Category("Sides")
                    Product(32106, sides, "Chips")
                    Dim f = Screen.LoggedIn(32106)
-                   HoursCouponTests.Tab(f, "metroTabPage3")
+                   Screen.Tab(f, "metroTabPage3")
                    f.t_product1.Text = "Garlic Bread" : f.t_productLong1.Text = "With herbs" : f.t_price1.Text = "$6.60"
                    f.isVeg1.Checked = True : f.isChilli1.Checked = False
                    f.btnAdd1.PerformClick()
@@ -117,7 +117,7 @@ Public Class ProductTests
                    Product(32107, Category("Sides"), "Chips")
                    HoursCouponTests.PutHours(32107, {0, 0, 0, 0})
                    Dim f = Screen.LoggedIn(32107)
-                   HoursCouponTests.Tab(f, "metroTabPage3")
+                   Screen.Tab(f, "metroTabPage3")
                    For Each entry In {({" ", "5"}), ({"Salad", ""}), ({"Salad", "five"})}
                        f.t_product1.Text = entry(0) : f.t_price1.Text = entry(1)
                        f.btnAdd1.PerformClick()

@@ -18,6 +18,11 @@ Public Module Screen
         Return f
     End Function
 
+    ''' <summary>Selects a tab page, as a user's click does; a hidden page's buttons do not click.</summary>
+    Public Sub Tab(f As PrinoRa.frmMain, page As String)
+        Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = Ui.Ctl(Of TabPage)(f, page)
+    End Sub
+
     Public Function Pages(f As PrinoRa.frmMain) As String()
         Return Ui.Ctl(Of TabControl)(f, "metroTabControl").TabPages.Cast(Of TabPage).Select(Function(p) p.Name).ToArray()
     End Function

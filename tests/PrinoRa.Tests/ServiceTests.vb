@@ -22,7 +22,7 @@ Public Class ServiceTests
                    Db.Exec("insert into orders (t_storeID, t_customerID, t_date) values (35001, (select max(t_userID) from users), @p0)", Now)
                    Dim f = Screen.LoggedIn(35001)
                    Assert.Equal("target count: 3 customers.", f.lblTargetCount.Text)
-                   Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = f.metroTabPage4
+                   Screen.Tab(f, "metroTabPage4")
                    f.t_message.Text = "Half price pizza tonight"
                    f.btnSend.PerformClick()
                    Dim sent = Records("push")
@@ -30,7 +30,7 @@ Public Class ServiceTests
                    Assert.Contains("Pizza 35001", sent)
                    Assert.Contains("app35001", sent)
                    Assert.Equal("Sent: Your push notifications have been sent.", Ui.Boxes.Last())
-                   Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = f.metroTabPage4
+                   Screen.Tab(f, "metroTabPage4")
                    f.t_message.Text = New String("x"c, 150)
                    f.btnSend.PerformClick()
                    Assert.Equal("Error: Your message must be less than 150 characters long.", Ui.Boxes.Last())
@@ -44,7 +44,7 @@ Public Class ServiceTests
         Ui.Run(Sub()
                    Invites(35101)
                    Dim f = Screen.LoggedIn(35101)
-                   Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = f.metroTabPage7
+                   Screen.Tab(f, "metroTabPage7")
                    Ui.Ctl(Of Button)(f, "btnSms_0").PerformClick()
                    Dim keyDown = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                    For Each k In {Keys.D4, Keys.NumPad1, Keys.D2, Keys.D3, Keys.D4, Keys.D5, Keys.D6, Keys.D7, Keys.D8, Keys.D9, Keys.Back, Keys.D8}
@@ -71,7 +71,7 @@ Public Class ServiceTests
                        Db.Exec("insert into invites (t_storeID, t_mobile, t_date) values (35201, '400000000', @p0)", Now)
                    Next
                    Dim f = Screen.LoggedIn(35201)
-                   Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = f.metroTabPage7
+                   Screen.Tab(f, "metroTabPage7")
                    f.lblSMSNumber.Text = "041234567"
                    f.btnSms_Send.PerformClick()
                    Assert.Equal("Invalid Mobile Number: Please enter a 10 digit mobile number.", Ui.Boxes.Last())
@@ -86,7 +86,7 @@ Public Class ServiceTests
     Public Sub CardPaymentGoesToTheGatewayAndShowsTheAnswer()
         Ui.Run(Sub()
                    Dim f = Screen.LoggedIn(25018)
-                   Ui.Ctl(Of TabControl)(f, "metroTabControl").SelectedTab = f.metroTabPage5
+                   Screen.Tab(f, "metroTabPage5")
                    f.t_thaiCC.Text = "411111111111111"
                    f.t_thaicvn.Text = "123"
                    f.t_thaitotal.Text = "12.50"
