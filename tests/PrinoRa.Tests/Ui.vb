@@ -7,7 +7,7 @@ Public Module Ui
     Private marshal As Control
     Private ReadOnly answers As New Queue(Of DialogResult)
     Private ReadOnly files As New Queue(Of String)
-    ''' <summary>The text of every box shown since the last Reset, caption first.</summary>
+    ''' <summary>The text of every box shown during the current Run, caption first.</summary>
     Public ReadOnly Boxes As New List(Of String)
 
     ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
