@@ -152,6 +152,17 @@ Namespace Controls
     Public Class MetroTabControl
         Inherits TabControl
         Public Property UseSelectable As Boolean
+
+        ' Mono's TabControl keeps SelectedIndex when the selected page is removed and leaves the
+        ' page that moves into that index hidden; selecting it afresh shows it.
+        Protected Overrides Sub OnControlRemoved(e As ControlEventArgs)
+            MyBase.OnControlRemoved(e)
+            Dim index As Integer = SelectedIndex
+            If index >= 0 AndAlso index < TabCount AndAlso Not TabPages(index).Visible Then
+                SelectedIndex = -1
+                SelectedIndex = index
+            End If
+        End Sub
     End Class
 
     Public Class MetroTabPage

@@ -102,16 +102,29 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub EscAndLogoutLeaveTheLoginTabAlone()
+    Public Sub EscAndLogoutLeaveTheLoginTabAloneToLogInAgain()
         Ui.Run(Sub()
                    Dim f = Screen.LoggedIn(31401)
+                   Dim logInAgain = Sub()
+                                        ' The login's loader hides the tabs for one tick of Timer1.
+                                        Dim tabs = Ui.Ctl(Of TabControl)(f, "metroTabControl")
+                                        Dim waited = Stopwatch.StartNew()
+                                        While Not tabs.Visible AndAlso waited.ElapsedMilliseconds < 5000
+                                            Application.DoEvents()
+                                            Threading.Thread.Sleep(20)
+                                        End While
+                                        Assert.Equal({"metroTabPage1"}, Screen.Pages(f))
+                                        Assert.True(f.t_storeID.Visible)
+                                        f.t_storeID.Text = "31401"
+                                        f.t_password.Text = "pass31401"
+                                        f.btnLogin.PerformClick()
+                                        Assert.Contains("metroTabPage8", Screen.Pages(f))
+                                    End Sub
                    f.me_KeyPress(f, New KeyPressEventArgs(Chr(Keys.Escape)))
-                   Assert.Equal({"metroTabPage1"}, Screen.Pages(f))
-                   f.Close()
-                   f = Screen.LoggedIn(31401)
+                   logInAgain()
                    Ui.Ctl(Of Button)(f, "btnLogout").PerformClick()
-                   Assert.Equal({"metroTabPage1"}, Screen.Pages(f))
                    Assert.False(Ui.Ctl(Of ComboBox)(f, "cboStores").Visible)
+                   logInAgain()
                    f.Close()
                End Sub)
     End Sub
