@@ -361,6 +361,7 @@ Partial Public Class frmMain
         isVeg1.Checked = False
         isChilli1.Checked = False
         lblAdded.Text = "Product (ID: " & lastID & ") added."
+        lblAdded.Visible = True
     End Sub
 
     Private Sub btnPopups_Click(sender As Object, e As EventArgs) Handles btnPopups.Click

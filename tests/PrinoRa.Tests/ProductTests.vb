@@ -104,6 +104,7 @@ Public Class ProductTests
                    f.btnAdd1.PerformClick()
                    Dim id = CInt(Db.Scalar("select max(t_productID) from products where t_storeID = 32106"))
                    Assert.Equal("Product (ID: " & id & ") added.", f.lblAdded.Text)
+                   Assert.True(f.lblAdded.Visible)
                    Assert.Equal("Garlic Bread|With herbs", Db.Scalar("select t_product + '|' + t_desc from products where t_productID = @p0", id))
                    Assert.Equal({6.6, 6.0, 6.6, sides, 101}, {"t_price", "t_priceEx", "t_competition", "t_categoryID", "t_veg * 100 + t_chilli * 10 + t_show"}.Select(Function(c) CDbl(Db.Scalar("select " & c & " from products where t_productID = @p0", id))).ToArray())
                    Assert.Equal("", f.t_product1.Text)
