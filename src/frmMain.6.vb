@@ -496,6 +496,7 @@ Partial Public Class frmMain
 
             Dim sr As New StreamReader(myhttpresponse.GetResponseStream)
             Dim returnstring As String = sr.ReadToEnd
+            sr.Close()
         Catch ex As Exception
 
         End Try

@@ -35,8 +35,7 @@ Public Module HttpHosts
     End Sub
 
     ' A minimal HTTP/1.1 server: one request a connection, Expect: 100-continue and Content-Length
-    ' bodies. Mono's client keeps a kept-alive connection busy until the program closes the
-    ' response, which doSendWholesaleSMS never does, so every answer closes its connection.
+    ' bodies; every answer closes its connection.
     Private Sub Talk(cl As TcpClient)
         cl.ReceiveTimeout = 60000
         Using cl

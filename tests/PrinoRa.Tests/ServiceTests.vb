@@ -54,10 +54,16 @@ Public Class ServiceTests
                    f.t_inviteMessage.Text = "Try our new app, 10% off"
                    f.btnSms_Send.PerformClick()
                    Assert.Equal("Sent: Your SMS has been sent.", Ui.Boxes.Last())
+                   ' Three in one run: each reply must be closed for the next to go out.
+                   For Each number In {"0498765432", "0411222333"}
+                       f.lblSMSNumber.Text = number
+                       f.btnSms_Send.PerformClick()
+                   Next
                    Dim sent = Records("wholesalesms")
                    Assert.Contains("Try our new app, 10% off iPhone: ios.link, Android: android.link.", sent)
-                   Assert.Contains("412345678", sent)
+                   Assert.True({"412345678", "498765432", "411222333"}.All(Function(n) sent.Contains(n)), sent)
                    Assert.Equal(1, CInt(Db.Scalar("select count(*) from invites where t_storeID = 35101 and t_mobile = '412345678'")))
+                   Assert.Equal(3, CInt(Db.Scalar("select count(*) from invites where t_storeID = 35101")))
                    Assert.Equal("Try our new app, 10% off", Db.Scalar("select t_message from inviteStores where t_storeID = 35101"))
                    f.Close()
                End Sub)
