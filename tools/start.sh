@@ -10,6 +10,6 @@ export MONO_IOMAP=all
 # language is set.
 case "${LANG:-C}" in C|C.*|POSIX) export LANG=en_AU.UTF-8 ;; esac
 if [ -z "$DISPLAY" ]; then
-  exec xvfb-run -a -s "-screen 0 1280x1024x24" mono src/bin/Debug/net48/PrinoRa.exe
+  exec xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" mono src/bin/Debug/net48/PrinoRa.exe
 fi
 exec mono src/bin/Debug/net48/PrinoRa.exe

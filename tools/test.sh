@@ -3,6 +3,8 @@
 # under Mono and Xvfb, and ends with the line "N passed, N failed".
 cd "$(dirname "$0")/.."
 exec 9>/tmp/prinora-test.lock && flock 9
+# Build nodes left running would hold the lock above.
+export MSBUILDDISABLENODEREUSE=1
 bash tools/setup.sh || exit 1
 dotnet build -v q -nologo tests/PrinoRa.Tests/PrinoRa.Tests.vbproj >/dev/null || exit 1
 # A fresh database, with hosts of its own.
@@ -12,7 +14,9 @@ rm -f data/test.db data/test-results.xml
 bash tools/hosts.sh data/test.db || exit 1
 out=tests/PrinoRa.Tests/bin/Debug/net48
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
+# -noreset: Mono's Windows Forms opens the display twice at start, and an Xvfb that resets when
+# its first client leaves now and then drops the second ("Could not open display").
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" \
   mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   $out/PrinoRa.Tests.dll -parallel none -noshadow -xml data/test-results.xml "$@"
 kill "$(cat data/test-hosts.pid)" 2>/dev/null
