@@ -1,10 +1,9 @@
 #!/usr/bin/env bash
 # Builds PrinoRa and its tests, starts the stand-in hosts on a fresh database, runs the tests
 # under Mono and Xvfb, and ends with the line "N passed, N failed".
+# One run at a time. flock alone holds the lock, so that build servers left running don't keep it.
+[ -n "$PRINORA_TEST_LOCKED" ] || PRINORA_TEST_LOCKED=1 exec flock -o /tmp/prinora-test.lock bash "$0" "$@"
 cd "$(dirname "$0")/.."
-exec 9>/tmp/prinora-test.lock && flock 9
-# Build nodes left running would hold the lock above.
-export MSBUILDDISABLENODEREUSE=1
 bash tools/setup.sh || exit 1
 dotnet build -v q -nologo tests/PrinoRa.Tests/PrinoRa.Tests.vbproj >/dev/null || exit 1
 # A fresh database, with hosts of its own.
