@@ -33,8 +33,8 @@ Public Class mainFunctions
             Dim t_start4 As DateTime = #2020-04-05#
             Dim t_end4 As DateTime = #2020-10-04#
 
-            ' Only the four listed years have windows. From the end of 2020 on, this branch always
-            ' returns 11.
+            ' The four listed years have fixed windows. From 2021 on, the window runs from the first
+            ' Sunday of April to the first Sunday of October.
             offset = 11.0
             If ts >= t_start And ts <= t_end Then
                 offset = 10
@@ -43,6 +43,8 @@ Public Class mainFunctions
             ElseIf ts >= t_start3 And ts <= t_end3 Then
                 offset = 10
             ElseIf ts >= t_start4 And ts <= t_end4 Then
+                offset = 10
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 4, 1) And ts <= nthSunday(ts.Year, 10, 1) Then
                 offset = 10
             End If
             'South Australia, Northen territory
@@ -73,8 +75,8 @@ Public Class mainFunctions
             Dim t_start4 As DateTime = #2020-03-08#
             Dim t_end4 As DateTime = #2020-11-01#
 
-            ' Example: 2019-07-01 falls inside the third window and gives -6. Any date after
-            ' 2020-11-01 gives -7.
+            ' Example: 2019-07-01 falls inside the third window and gives -6. A date outside every
+            ' window gives -7.
             offset = -7
             If ts >= t_start And ts <= t_end Then
                 offset = -6
@@ -83,6 +85,8 @@ Public Class mainFunctions
             ElseIf ts >= t_start3 And ts <= t_end3 Then
                 offset = -6
             ElseIf ts >= t_start4 And ts <= t_end4 Then
+                offset = -6
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 2) And ts <= nthSunday(ts.Year, 11, 1) Then
                 offset = -6
             End If
         ElseIf (t_zone = "nov") Then
@@ -108,6 +112,8 @@ Public Class mainFunctions
             ElseIf ts >= t_start3 And ts <= t_end3 Then
                 offset = -3
             ElseIf ts >= t_start4 And ts <= t_end4 Then
+                offset = -3
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 2) And ts <= nthSunday(ts.Year, 11, 1) Then
                 offset = -3
             End If
             'Canada
@@ -135,6 +141,8 @@ Public Class mainFunctions
                 offset = -4
             ElseIf ts >= t_start4 And ts <= t_end4 Then
                 offset = -4
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 2) And ts <= nthSunday(ts.Year, 11, 1) Then
+                offset = -4
             End If
             'California, Mexico
         ElseIf (t_zone = "cal") Or (t_zone = "mst") Then
@@ -160,6 +168,8 @@ Public Class mainFunctions
             ElseIf ts >= t_start3 And ts <= t_end3 Then
                 offset = -7
             ElseIf ts >= t_start4 And ts <= t_end4 Then
+                offset = -7
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 2) And ts <= nthSunday(ts.Year, 11, 1) Then
                 offset = -7
             End If
             'Los Mochis - Mexico
@@ -187,6 +197,8 @@ Public Class mainFunctions
                 offset = -6
             ElseIf ts >= t_start4 And ts <= t_end4 Then
                 offset = -6
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 2) And ts <= nthSunday(ts.Year, 11, 1) Then
+                offset = -6
             End If
             'Central America
         ElseIf (t_zone = "cdt") Then
@@ -212,6 +224,8 @@ Public Class mainFunctions
             ElseIf ts >= t_start3 And ts <= t_end3 Then
                 offset = -5
             ElseIf ts >= t_start4 And ts <= t_end4 Then
+                offset = -5
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 2) And ts <= nthSunday(ts.Year, 11, 1) Then
                 offset = -5
             End If
             'London, Portugal
@@ -241,6 +255,8 @@ Public Class mainFunctions
                 offset = 1
             ElseIf ts >= t_start4 And ts <= t_end4 Then
                 offset = 1
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 0) And ts <= nthSunday(ts.Year, 10, 0) Then
+                offset = 1
             End If
             'Austria, Belgium, Crotia, Czech Republic, Denmark, France, Germany, Italy, Hungary, Ireland, Poland, Portugal, Netherlands
         ElseIf (t_zone = "france") Or (t_zone = "germany") Or (t_zone = "italy") Or (t_zone = "spain") Then
@@ -267,6 +283,8 @@ Public Class mainFunctions
                 offset = 2
             ElseIf ts >= t_start4 And ts <= t_end4 Then
                 offset = 2
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 0) And ts <= nthSunday(ts.Year, 10, 0) Then
+                offset = 2
             End If
             'Lebanon
         ElseIf (t_zone = "leb") Then
@@ -278,9 +296,8 @@ Public Class mainFunctions
             Dim t_start2 As DateTime = #2018-03-25#
             Dim t_end2 As DateTime = #2018-10-28#
 
-            ' This third start differs from the "uk" and European branches (03-29 rather than
-            ' 03-31). These blocks cannot be merged without losing that date.
-            Dim t_start3 As DateTime = #2019-03-29#
+            ' This third start matches the "uk" and European branches (03-31).
+            Dim t_start3 As DateTime = #2019-03-31#
             Dim t_end3 As DateTime = #2019-10-27#
 
             Dim t_start4 As DateTime = #2020-03-29#
@@ -294,6 +311,8 @@ Public Class mainFunctions
             ElseIf ts >= t_start3 And ts <= t_end3 Then
                 offset = 3
             ElseIf ts >= t_start4 And ts <= t_end4 Then
+                offset = 3
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 0) And ts <= nthSunday(ts.Year, 10, 0) Then
                 offset = 3
             End If
             'Israel
@@ -323,6 +342,8 @@ Public Class mainFunctions
                 offset = 3
             ElseIf ts >= t_start4 And ts <= t_end4 Then
                 offset = 3
+            ElseIf ts.Year > 2020 And ts >= nthSunday(ts.Year, 3, 0).AddDays(-2) And ts <= nthSunday(ts.Year, 10, 0) Then
+                offset = 3
             End If
             'Kuwait, Qatar, Saudi Arabia, Madagasgar
         ElseIf (t_zone = "qtr") Or (t_zone = "saudi") Or (t_zone = "kuwait") Then
@@ -336,6 +357,16 @@ Public Class mainFunctions
         ' Windows within each branch never overlap, so at most one ElseIf matches. Their order
         ' does not change the result.
         Return offset
+    End Function
+
+    ' Returns the n-th Sunday of a month at midnight; n = 0 gives the last Sunday.
+    Private Shared Function nthSunday(ByVal year As Integer, ByVal month As Integer, ByVal n As Integer) As DateTime
+        If n = 0 Then
+            Dim d As DateTime = New DateTime(year, month, DateTime.DaysInMonth(year, month))
+            Return d.AddDays(-CInt(d.DayOfWeek))
+        End If
+        Dim first As DateTime = New DateTime(year, month, 1)
+        Return first.AddDays((7 - CInt(first.DayOfWeek)) Mod 7 + 7 * (n - 1))
     End Function
 End Class
 End Namespace

@@ -142,10 +142,21 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    ''' <summary>1 when the day's noon falls in summer time under a rule of n-th Sundays (5 for the last) changing at midnight, else 0.</summary>
+    Private Shared Function SummerTime(day As Date, startMonth As Integer, startWeek As Integer, endMonth As Integer, endWeek As Integer) As Double
+        Dim rule = TimeZoneInfo.AdjustmentRule.CreateAdjustmentRule(Date.MinValue, Date.MaxValue.Date, TimeSpan.FromHours(1),
+            TimeZoneInfo.TransitionTime.CreateFloatingDateRule(New Date(1, 1, 1), startMonth, startWeek, DayOfWeek.Sunday),
+            TimeZoneInfo.TransitionTime.CreateFloatingDateRule(New Date(1, 1, 1), endMonth, endWeek, DayOfWeek.Sunday))
+        Dim zone = TimeZoneInfo.CreateCustomTimeZone("rule", TimeSpan.Zero, "rule", "rule", "rule", {rule})
+        Return If(zone.IsDaylightSavingTime(DateTime.SpecifyKind(day.Date.AddHours(12), DateTimeKind.Unspecified)), 1.0, 0.0)
+    End Function
+
     <Fact>
-    Public Sub RegionOffsetsOutsideTheListedWindows()
-        ' The summer windows end in 2020, so today every region has its standard offset.
+    Public Sub RegionOffsetsFollowEachRegionsSummerTime()
+        Dim south = SummerTime(Today, 10, 1, 4, 1), north = SummerTime(Today, 3, 2, 11, 1), europe = SummerTime(Today, 3, 5, 10, 5)
+        ' Israel's summer time starts on the Friday before the European Sunday.
+        Dim israel = Math.Max(europe, SummerTime(Today.AddDays(2), 3, 5, 10, 5))
         Dim offsets = {"syd", "victoria", "sa", "northernT", "qld", "wa", "alb", "nov", "flo", "ontario", "cal", "mdt", "cdt", "uk", "germany", "leb", "israel", "saudi", "uae", "egypt", "nowhere"}.Select(Function(z) PrinoRa.CommonPrinoRa.mainFunctions.getHoursForClockins(z)).ToArray()
-        Assert.Equal({11.0, 11.0, 9.5, 9.5, 10.0, 8.0, -7.0, -4.0, -5.0, -5.0, -8.0, -7.0, -6.0, 0.0, 1.0, 2.0, 2.0, 3.0, 4.0, 2.0, 11.0}, offsets)
+        Assert.Equal({10 + south, 10 + south, 9.5, 9.5, 10.0, 8.0, -7 + north, -4 + north, -5 + north, -5 + north, -8 + north, -7 + north, -6 + north, 0 + europe, 1 + europe, 2 + europe, 2 + israel, 3.0, 4.0, 2.0, 11.0}, offsets)
     End Sub
 End Class
