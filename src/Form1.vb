@@ -32,34 +32,37 @@ Public Class Form1
 
                 Dim name = "G'day, "
                 ' An empty first name falls back to the "G'day, " greeting.
-                If dr("t_name") <> "" Then
+                If Not IsDBNull(dr("t_name")) AndAlso dr("t_name") <> "" Then
                     name = dr("t_name") & ", "
                 End If
 
 
-                Dim webClient As WebClient = New WebClient
-                webClient.Headers.Add("user-agent", "Mozilla/4.0 (compatible; MSIE 6.0; Windows NT 5.2; .NET CLR 1.0.3705;)")
+                Using webClient As WebClient = New WebClient
+                    webClient.Headers.Add("user-agent", "Mozilla/4.0 (compatible; MSIE 6.0; Windows NT 5.2; .NET CLR 1.0.3705;)")
 
-                webClient.QueryString.Add("username", "YOUR_SMS_USERNAME")
-                webClient.QueryString.Add("password", "YOUR_SMS_PASSWORD")
-                ' The nine stored digits get the +61 prefix, e.g. 412345678 becomes +61412345678.
-                webClient.QueryString.Add("to", "+61" & dr("t_mobile"))
-                webClient.QueryString.Add("from", "BrivoviaPizza")
-                webClient.QueryString.Add("message", name + "we have a new App, get 10% off your first order! Download iPhone: http://links.example/ios Android: http://links.example/android or: www.shop.example")
-                webClient.QueryString.Add("ref", "456")
-                webClient.QueryString.Add("maxsplit", "1")
+                    webClient.QueryString.Add("username", "YOUR_SMS_USERNAME")
+                    webClient.QueryString.Add("password", "YOUR_SMS_PASSWORD")
+                    ' The nine stored digits get the +61 prefix, e.g. 412345678 becomes +61412345678.
+                    webClient.QueryString.Add("to", "+61" & dr("t_mobile"))
+                    webClient.QueryString.Add("from", "BrivoviaPizza")
+                    webClient.QueryString.Add("message", name + "we have a new App, get 10% off your first order! Download iPhone: http://links.example/ios Android: http://links.example/android or: www.shop.example")
+                    webClient.QueryString.Add("ref", "456")
+                    webClient.QueryString.Add("maxsplit", "1")
 
-                Dim resultString As String = appConstants.SmsBroadcastUrl
-                Dim result = webClient.OpenRead(resultString)
+                    Dim resultString As String = appConstants.SmsBroadcastUrl
+                    Using result = webClient.OpenRead(resultString)
 
-                Dim reader As StreamReader = New StreamReader(result)
-                Dim json As String = reader.ReadToEnd()
-                result.Close()
-                reader.Close()
+                        Using reader As StreamReader = New StreamReader(result)
+                            Dim json As String = reader.ReadToEnd()
+                            result.Close()
+                            reader.Close()
+                        End Using
+                    End Using
+                End Using
             End While
 
         Catch ex As Exception
-
+            Throw
         Finally
             CMD.Connection.Close()
         End Try
