@@ -17,6 +17,7 @@ Partial Public Class frmMain
     Public Sub me_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Chr(Keys.Escape) Then
             e.Handled = True
+            startPopulating = 0
             ' Removing first re-adds the login page as the last page whether or not it was already
             ' present.
             metroTabControl.TabPages.Remove(metroTabPage1)
@@ -88,12 +89,15 @@ Partial Public Class frmMain
                 ' Returns the 100 newest orders. Pickup orders show a delivery fee of 0. A payment
                 ' code of ACCT shows as Cash and LOYA as Loyalty. Anything else, including an
                 ' order with no payment row, shows as Credit Card. More than one payment row for
-                ' an order makes the subquery fail, and the empty Catch leaves the grid as it was.
+                ' an order makes the subquery fail, and the Catch clears the grid and reports it.
                 .SelectCommand.CommandText = "Select top 100 t_orderID, convert(varchar, DATEADD(hour, " & timeBy & ", t_date), 0) as orderDate, (select t_name from users where t_userID = O.t_customerID) as customer, t_discount, (CASE WHEN t_delivery = 0 THEN 0 ELSE t_deliveryFee END) as t_deliveryFee, t_total, (CASE WHEN t_delivery = '0' THEN 'Pick Up' ELSE 'Delivery' END) as t_type, (CASE WHEN (select t_card from orderPayment where t_orderID = O.t_orderID) = 'ACCT' THEN 'Cash' WHEN (select t_card from orderPayment where t_orderID = O.t_orderID) = 'LOYA' THEN 'Loyalty' ELSE 'Credit Card' END) as PaymentHow from orders O where t_storeID = " & storeID & " order by t_orderID desc"
                 .SelectCommand.CommandType = CommandType.Text
                 conn.Open()
-                .Fill(ds, "orders")
-                conn.Close()
+                Try
+                    .Fill(ds, "orders")
+                Finally
+                    conn.Close()
+                End Try
             End With
 
             grdOrders.AutoGenerateColumns = True
@@ -151,12 +155,14 @@ Partial Public Class frmMain
             style = Nothing
             'end order grid...
         Catch ex As Exception
-
+            grdOrders.DataSource = Nothing
+            MessageBox.Show(ex.Message)
         End Try
-        ' This runs even when the grid load failed. It appends without clearing, and the
+        ' This runs even when the grid load failed. It rebuilds the list from scratch, and the
         ' store-change handler replaces the list afterwards.
         allProducts = New List(Of DTO.product)
         allProducts = getAllProductsForAllCategories()
+        allProductsWithPopup = New List(Of DTO.popups)
         popup = New DTO.popups
         ' Entry 0 is a placeholder with product id 0; only products with a popup id above 0 follow
         ' it.
@@ -231,6 +237,7 @@ Partial Public Class frmMain
     Private Sub btnLogout_Click(sender As Object, e As EventArgs) Handles btnLogout.Click
         cboStores.Visible = False
         btnLogout.Visible = False
+        startPopulating = 0
         ' Logout is visible only after login, when this page has already been removed.
         metroTabControl.TabPages.Add(metroTabPage1)
         metroTabControl.TabPages.Remove(metroTabPage2)
@@ -270,7 +277,7 @@ Partial Public Class frmMain
             doLoadNewStore()
             resetOrderGrid()
             resetCoupon()
-            ' This is rebuilt after resetOrderGrid has appended to the old list.
+            ' This is rebuilt again after resetOrderGrid has built it.
             allProductsWithPopup = New List(Of DTO.popups)
             Dim allProducts As New List(Of DTO.product)
             allProducts = getAllProductsForAllCategories()
@@ -371,8 +378,8 @@ Partial Public Class frmMain
         If t_storeID.Text = "457690" And (t_password.Text = "<ADMIN_PASSWORD_1>") Or t_storeID.Text = "123456" And t_password.Text = "<ADMIN_PASSWORD_2>" Then
             allLinked = "select t_storeID as t_storeIDLinked, t_store as storeName from stores where t_show = 1 order by t_storeID asc"
         Else
-            ' If the linked store is missing or its location is NULL, storeName is NULL. Assigning
-            ' that DBNull throws, which ends the read and keeps only the rows read so far.
+            ' If the linked store is missing or its location is NULL, storeName is NULL, and that
+            ' store is listed with an empty name.
             allLinked = "select t_storeIDLinked, (select t_store + ' ' + t_location from stores where t_storeID = S.t_storeIDLinked) as storeName from storesLinked S where t_storeID = " & thisStoreID & " order by t_storeID asc"
         End If
         Dim allStores As New List(Of DTO.cboStores)
@@ -389,7 +396,7 @@ Partial Public Class frmMain
                     Dim store As New DTO.cboStores
 
                     store.t_storeIDProperty = strReader("t_storeIDLinked")
-                    store.t_storeProperty = strReader("storeName")
+                    store.t_storeProperty = strReader("storeName").ToString()
                     allStores.Add(store)
                 End While
             End With

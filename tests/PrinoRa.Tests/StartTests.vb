@@ -130,13 +130,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AFailingOrdersQueryLeavesTheGridAsItWas()
+    Public Sub AFailingOrdersQueryEmptiesTheGridAndSaysSo()
         Ui.Run(Sub()
                    ' Two payment rows for one order make the payment sub-query fail on the server.
                    Db.Exec("insert into orders (t_storeID, t_date, t_total) values (31501, @p0, 8)", Now)
                    Db.Exec("insert into orderPayment (t_orderID, t_card) values ((select max(t_orderID) from orders), 'ACCT'), ((select max(t_orderID) from orders), 'LOYA')")
                    Dim f = Screen.LoggedIn(31501)
                    Assert.Null(Ui.Ctl(Of DataGridView)(f, "grdOrders").DataSource)
+                   Assert.Contains(Ui.Boxes, Function(b) b.Contains("Subquery returned more than 1 value"))
                    Assert.Equal({"metroTabPage8", "metroTabPage6", "metroTabPage2", "metroTabPage3", "metroTabPage4", "metroTabPage7", "metroTabPage9"}, Screen.Pages(f))
                    f.Close()
                End Sub)
