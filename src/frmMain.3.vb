@@ -547,7 +547,8 @@ Partial Public Class frmMain
             ' strCount holds the rows changed across all seven statements.
             strCount = SQLAdapter.ExecuteNonQuery
         Catch ex As SqlClient.SqlException
-
+            MetroFramework.MetroMessageBox.Show(Me, "The hours could not be saved. " & ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         Finally
             SQLAdapter.Connection.Close()
 
@@ -623,6 +624,7 @@ Partial Public Class frmMain
             End While
 
         Catch ex As Exception
+            MsgBox("Error downloading your data! Restart program.")
 
         Finally
             SQLAdapter.Connection.Close()
@@ -676,7 +678,7 @@ Partial Public Class frmMain
 
         Dim products As New List(Of product)
         ' An item without a dash gives an empty list and no query is run.
-        If cboCategories.SelectedItem.Contains("-") = True Then
+        If cboCategories.SelectedItem IsNot Nothing AndAlso cboCategories.SelectedItem.Contains("-") = True Then
             ' The category ID is the text before the first dash, so a dash in the category name
             ' does no harm. Example: "12-Soft-Drinks" gives 12.
             Dim catID As Integer = CInt(cboCategories.SelectedItem.ToString.Substring(0, CInt(cboCategories.SelectedItem.IndexOf("-"))))

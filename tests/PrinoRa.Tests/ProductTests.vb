@@ -56,6 +56,17 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub CategoryButtonOfAStoreWithoutProductsListsNone()
+        Ui.Run(Sub()
+                   Dim f = Screen.LoggedIn(32108)
+                   Screen.Tab(f, "metroTabPage2")
+                   Ui.Ctl(Of Button)(f, "btnCategory").PerformClick()
+                   Assert.Empty(Ui.Ctl(Of ComboBox)(f, "cboProducts").Items)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PhotosOfTheRightSizeAreStoredAndShownAgain()
         Ui.Run(Sub()
                    Dim id = Product(32104, Category("Photos"), "Burger")
