@@ -35,6 +35,7 @@ Partial Public Class frmMain
                 localProduct = New product
             End While
         Catch ex As Exception
+            MetroMessageBox.Show(Me, "We could not load the products, please try again later.", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         Finally
             selectCommand.Connection.Close()
         End Try
@@ -64,13 +65,16 @@ Partial Public Class frmMain
                 ' A small photo must be exactly 100 x 100 pixels. Any other size is rejected and
                 ' nothing is uploaded.
                 If theImage.Height = 100 And theImage.Width = 100 Then
-                    PictureBox1.ImageLocation = theDialog.FileName
-                    PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
                     ' 0 selects the small picture table.
-                    uploadPhoto(productID, imgStr, 0)
+                    If uploadPhoto(productID, imgStr, 0) > 0 Then
+                        PictureBox1.ImageLocation = theDialog.FileName
+                        PictureBox1.SizeMode = PictureBoxSizeMode.Zoom
+                    End If
                 Else
                     MetroMessageBox.Show(Me, "Picture size must be 100*100.", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
                 End If
+                theImage.Dispose()
+                mstream.Dispose()
 
             End If
         End If
@@ -95,13 +99,16 @@ Partial Public Class frmMain
                 Dim theImage As Image = Image.FromStream(mstream)
                 ' A large photo must be exactly 500 wide by 333 high.
                 If theImage.Height = 333 And theImage.Width = 500 Then
-                    PictureBox2.ImageLocation = theDialog.FileName
-                    PictureBox2.SizeMode = PictureBoxSizeMode.Zoom
                     ' 1 selects the large picture table.
-                    uploadPhoto(productID, imgStr, 1)
+                    If uploadPhoto(productID, imgStr, 1) > 0 Then
+                        PictureBox2.ImageLocation = theDialog.FileName
+                        PictureBox2.SizeMode = PictureBoxSizeMode.Zoom
+                    End If
                 Else
                     MetroMessageBox.Show(Me, "Picture size must be 500*333 (width/height).", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
                 End If
+                theImage.Dispose()
+                mstream.Dispose()
 
             End If
         End If
@@ -133,6 +140,7 @@ Partial Public Class frmMain
             DBConnection.Open()                                                ' open connection, could fail
             updateNumberofRows = updateCommand.ExecuteNonQuery()                 ' execute command
         Catch ex As SqlException                                               ' if the command fails
+            MsgBox("Error while uploading!!")
         Finally                                                                ' if it fails, last statement executes
             updateCommand.Connection.Close()                                     ' close connection
         End Try
@@ -150,7 +158,7 @@ Partial Public Class frmMain
 
     Sub populateProduct()
         Try
-            If cboCategories.SelectedItem.Contains("-") = True Then
+            If cboProducts.SelectedItem IsNot Nothing AndAlso cboProducts.SelectedItem.ToString.Contains("-") Then
 
                 ' This local hides the field. The field is set from the row read below.
                 Dim productID As Integer = CInt(cboProducts.SelectedItem.ToString.Substring(0, cboProducts.SelectedItem.IndexOf("-")))
@@ -200,6 +208,8 @@ Partial Public Class frmMain
                         lblSaved.Text = ""
                     End While
                 Catch ex As Exception
+                    Me.productID = 0
+                    MetroMessageBox.Show(Me, "We could not load this product, please try again later.", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
                 Finally
                     selectCommand.Connection.Close()
                 End Try
@@ -223,7 +233,9 @@ Partial Public Class frmMain
             If Not String.Empty = Base64String Then
                 bytes = Convert.FromBase64String(Base64String)
                 Using ms As MemoryStream = New MemoryStream(bytes)
-                    resultImage = Image.FromStream(ms)
+                    Using streamImage As Image = Image.FromStream(ms)
+                        resultImage = New Bitmap(streamImage)
+                    End Using
                     If Not IsNothing(resultImage) Then
                         resultImage.Save(System.IO.Path.GetTempPath, ImageFormat.Jpeg)
                     End If
@@ -237,8 +249,8 @@ Partial Public Class frmMain
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
         If productID = 0 Then Return
-        ' A row count of 0 means no product matched productID, or the update raised a
-        ' SqlException.
+        ' A row count of 0 means no product matched productID, the update raised a
+        ' SqlException, or a price was not a number.
         If updateProduct() > 0 Then
             lblSaved.Text = "Product '" & t_product.Text & "' saved.."
             ' Resetting to 0 blocks Update and the photo links until another product is loaded.
@@ -254,6 +266,10 @@ Partial Public Class frmMain
 
     Public Function updateProduct() As Integer
         Dim sqlQuery As String = ""
+        If Not IsNumeric(t_price.Text) Or Not IsNumeric(t_menna.Text) Then
+            MetroMessageBox.Show(Me, "Price must be a number, e.g: 12.50!", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+            Return 0
+        End If
         'remove 10% from the price                
         Dim priceAfter10percentRemoved As Double
         If t_price.Text.Trim <> "" Then
@@ -348,13 +364,13 @@ Partial Public Class frmMain
                 lastID = insertDataReader("t_productID")
             End While
         Catch ex As Exception
-
+            MetroMessageBox.Show(Me, "We could not add your product, please try again later.", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+            Exit Sub
         Finally
             insertCommand.Connection.Close()
         End Try
 
-        ' The fields are cleared whether or not the insert worked. On failure the label shows ID
-        ' 0.
+        ' The fields are cleared only once the insert has worked.
         t_product1.Text = ""
         t_productLong1.Text = ""
         t_price1.Text = ""
@@ -382,8 +398,8 @@ Partial Public Class frmMain
     End Sub
 
     Function getProductTypes() As List(Of productOptions)
-        ' The ID comes from the product combo, not from the loaded productID field.
-        Dim productID As Integer = CInt(cboProducts.SelectedItem.ToString.Substring(0, cboProducts.SelectedItem.IndexOf("-")))
+        ' The ID comes from the loaded productID field, not from the product combo.
+        Dim productID As Integer = Me.productID
         Dim sqlQuery As String = "SELECT ID, t_type, t_typeDesc, t_min, t_max FROM productTypes where t_productID = " & productID & " order by ID asc"
         Dim selectCommand As New SqlCommand(sqlQuery, DBConnection)
         Dim selectDataReader As SqlDataReader
@@ -413,7 +429,7 @@ Partial Public Class frmMain
     End Function
     ' this function returns a list of product sub option table (in popup table, they are the options under the option)
     Function getProductTypeOptions() As List(Of productSubOptions)
-        Dim productID As Integer = CInt(cboProducts.SelectedItem.ToString.Substring(0, cboProducts.SelectedItem.IndexOf("-")))
+        Dim productID As Integer = Me.productID
         ' Only visible choices (t_show = 1) are returned, limited to this product's option types.
         Dim sqlQuery As String = "SELECT t_productTypeID, t_name, t_price FROM [dbo].[productTypeDetails] where t_show = 1 and t_productTypeID in (SELECT ID FROM productTypes where t_productID = " & productID & ") order by ID ASC"
         Dim selectCommand As New SqlCommand(sqlQuery, DBConnection)
@@ -435,6 +451,7 @@ Partial Public Class frmMain
 
             End While
         Catch ex As Exception
+            MsgBox("Error downloading your data! Restart program.")
 
         Finally
             selectCommand.Connection.Close()
@@ -477,7 +494,7 @@ Partial Public Class frmMain
                 count = selectDataReader("totalCount")
             End While
         Catch ex As Exception
-
+            MetroMessageBox.Show(Me, "We could not count the target customers, please try again later.", "Error", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
         Finally
             selectCommand.Connection.Close()
         End Try

@@ -16,14 +16,15 @@ Public Class PopupTests
         Next
     End Sub
 
-    ''' <summary>Logs in, loads the product the way a user does and clicks btnPopups.</summary>
-    Private Function Popup(store As Integer, product As Integer) As PrinoRa.frmPopups
+    ''' <summary>Logs in, loads the product the way a user does, picks another if told, and clicks btnPopups.</summary>
+    Private Function Popup(store As Integer, product As Integer, Optional thenPick As String = Nothing) As PrinoRa.frmPopups
         main = Screen.LoggedIn(store)
         Screen.Tab(main, "metroTabPage2")
         Ui.Ctl(Of Button)(main, "btnCategory").PerformClick()
         Dim products = Ui.Ctl(Of ComboBox)(main, "cboProducts")
         products.SelectedItem = products.Items.Cast(Of String).First(Function(p) p.StartsWith(product & "-"))
         Ui.Ctl(Of Button)(main, "btnProduct").PerformClick()
+        If thenPick IsNot Nothing Then products.SelectedItem = products.Items.Cast(Of String).First(Function(p) p.EndsWith("-" & thenPick))
         Ui.Ctl(Of Button)(main, "btnPopups").PerformClick()
         Application.DoEvents()
         Return Application.OpenForms.OfType(Of PrinoRa.frmPopups).Single()
@@ -49,7 +50,9 @@ Public Class PopupTests
                    Dim id = Product(33001, "Pizza")
                    Group(id, "Size", 1, 1, "Small", 0, "Large", 2.5)
                    Group(id, "Extras", 0, 100, "Cheese", 1)
-                   Dim p = Popup(33001, id)
+                   Db.Exec("insert into products (t_storeID, t_categoryID, t_product) select t_storeID, t_categoryID, 'Garlic Bread' from products where t_productID = @p0", id)
+                   ' The loaded product's options show, though the product box has moved on.
+                   Dim p = Popup(33001, id, "Garlic Bread")
                    Assert.Equal("Pizza", p.Text)
                    Assert.Equal({"Size", "Extras", "New?"}, Tabs(p))
                    Assert.Equal({"Size", "Pick Size", "Small", "0", "Large", "2.5", "Extras", "Cheese", "1", ""},

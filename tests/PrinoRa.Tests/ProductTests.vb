@@ -43,6 +43,9 @@ Public Class ProductTests
                    Assert.Equal({True, True, False}, {f.t_show.Checked, f.isVeg.Checked, f.isChilli.Checked})
                    Assert.True(Ui.Ctl(Of Button)(f, "btnPopups").Visible)
                    Assert.Null(f.PictureBox1.Image)
+                   f.t_price.Text = "twelve"
+                   f.btnUpdate.PerformClick()
+                   Assert.Contains("Error : Price must be a number, e.g: 12.50!", Ui.Boxes)
                    f.t_product.Text = "Margherita XL" : f.t_productLong.Text = "Larger" : f.t_price.Text = "16.5" : f.t_menna.Text = "18"
                    f.t_show.Checked = False : f.isVeg.Checked = False : f.isChilli.Checked = True
                    f.btnUpdate.PerformClick()
