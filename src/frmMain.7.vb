@@ -58,7 +58,14 @@ Partial Public Class frmMain
                 ' Lets the service call run for up to five hours before it times out.
                 client.InnerChannel.OperationTimeout = New TimeSpan(5, 0, 0)
 
-                Dim printString As String() = client.doPrintOrder(8855, 25000, orderID)
+                Dim printString As String() = Nothing
+                Try
+                    printString = client.doPrintOrder(8855, 25000, orderID)
+                    client.Close()
+                Catch
+                    client.Abort()
+                    Throw
+                End Try
 
                 Dim printString_trimmed As String = String.Empty
                 ' Index 0 of the returned array is never shown. Each later line is read as a
