@@ -87,6 +87,22 @@ Partial Public Class frmPopups
         End If
 
         '-------------------------------------------------------------------clear all
+        t_type_1.Text = ""
+        t_typeLong_1.Text = ""
+        t_min_1.SelectedIndex = -1
+        t_max_1.SelectedIndex = -1
+        t_type_2.Text = ""
+        t_typeLong_2.Text = ""
+        t_min_2.SelectedIndex = -1
+        t_max_2.SelectedIndex = -1
+        t_type_3.Text = ""
+        t_typeLong_3.Text = ""
+        t_min_3.SelectedIndex = -1
+        t_max_3.SelectedIndex = -1
+        t_type_4.Text = ""
+        t_typeLong_4.Text = ""
+        t_min_4.SelectedIndex = -1
+        t_max_4.SelectedIndex = -1
         t_name_1_1.Text = ""
         ' From the line above through the group 4 block, all 240 fields are blanked: 4 groups × 30
         ' rows × a name and a price. The fill below writes only rows that receive an option.

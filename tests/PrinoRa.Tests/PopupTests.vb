@@ -79,6 +79,9 @@ Public Class PopupTests
                    Assert.Equal(other & "-Burger", same.Text)
                    Assert.Equal({"Sauce", "New?"}, Tabs(p))
                    Assert.Equal({"Sauce", "BBQ", "0.5", "Garlic"}, Text(p, "t_type_1", "t_name_1_1", "t_price_1_1", "t_name_1_2"))
+                   same.SelectedIndex = 0
+                   Assert.Equal({"New?"}, Tabs(p))
+                   Assert.Equal({"", ""}, Text(p, "t_type_1", "t_typeLong_1"))
                    p.Close()
                    main.Close()
                End Sub)
