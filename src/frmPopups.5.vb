@@ -3,21 +3,22 @@ Partial Public Class frmPopups
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
 
-        If checkForErrors() = 1 Then
+        ' Names are compared before checkForErrors, which writes the options once its own checks pass.
+        If checkForErrorsAgain() = 0 Then
 
-            If checkForErrorsAgain() = 0 Then
+            If checkForErrors() = 1 Then
 
                 Me.Close()
 
             Else
 
-                MetroFramework.MetroMessageBox.Show(Me, "The Type for each popup has to have a different name!!", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+                MetroFramework.MetroMessageBox.Show(Me, "There was an error with your input. Please enter text and numbers in the boxes then try again.", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
 
             End If
 
         Else
 
-            MetroFramework.MetroMessageBox.Show(Me, "There was an error with your input. Please enter text and numbers in the boxes then try again.", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
+            MetroFramework.MetroMessageBox.Show(Me, "The Type for each popup has to have a different name!!", "Error ", MessageBoxButtons.OKCancel, MessageBoxIcon.Error)
 
         End If
 
@@ -34,8 +35,7 @@ Partial Public Class frmPopups
         Dim type3 As String = t_type_3.Text
         Dim type4 As String = t_type_4.Text
 
-        ' Only boxes filled in order from the first are compared. With box 3 empty, just boxes 1
-        ' and 2 are checked, and with box 1 or 2 empty nothing is.
+        ' Every pair of filled-in boxes is compared, whichever boxes are left empty.
         If type1 <> "" And type2 <> "" And type3 <> "" And type4 <> "" Then
 
             If type1 = type2 Or
@@ -66,6 +66,14 @@ Partial Public Class frmPopups
                 Return 1
 
             End If
+
+        End If
+
+        If (type1 <> "" And (type1 = type2 Or type1 = type3 Or type1 = type4)) Or
+            (type2 <> "" And (type2 = type3 Or type2 = type4)) Or
+                (type3 <> "" And type3 = type4) Then
+
+            Return 1
 
         End If
 

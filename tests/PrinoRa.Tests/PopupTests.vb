@@ -123,13 +123,14 @@ Public Class PopupTests
                                      Ui.Ctl(Of Button)(p, "btnSave").PerformClick()
                                      If p.IsDisposed Then Return False
                                      Assert.Equal({"Error : The Type for each popup has to have a different name!!"}, Ui.Boxes)
+                                     Assert.Equal("Size", Db.Rows("select t_type from productTypes where t_productID = @p0", id))
                                      Return True
                                  End Function
                    Assert.True(refused({"A", "B", "C", "A"}))
                    Assert.True(refused({"A", "B", "B", ""}))
                    Assert.True(refused({"A", "A", "", "B"}))
-                   ' Only names filled in order from the first are compared.
-                   Assert.False(refused({"A", "", "A", "B"}))
+                   Assert.True(refused({"A", "", "A", "B"}))
+                   p.Close()
                    main.Close()
                End Sub)
     End Sub
