@@ -1512,6 +1512,10 @@ Partial Public Class frmPopups
             End If
         End If
 
+        If iError = 2 Then
+            Return iError
+        End If
+
         Dim sql As String = String.Empty
         sql = "delete from productTypeDetails where t_productTypeID in (select ID from productTypes where t_productID = " & productIDHere & "); delete from productTypes where t_productID = " & productIDHere & ";"
 
@@ -1591,19 +1595,19 @@ Partial Public Class frmPopups
                 sTypes = "DECLARE @pTypeID int; SET @pTypeID = (select top 1 ID from productTypes where t_productID = " & productIDHere & " and t_type = '" & listUpType(i).t_typeProperty & "' and t_typeDesc = '" & listUpType(i).t_typeDescriptionProperty & "')"
                 If i = 0 Then
                     For j = 0 To list1.Count - 1
-                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list1(j).t_itemProperty.Replace("'", "''") & "', '', " & list1(j).t_priceProperty & ", 1);"
+                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list1(j).t_itemProperty & "', '', " & list1(j).t_priceProperty & ", 1);"
                     Next
                 ElseIf i = 1 Then
                     For j = 0 To list2.Count - 1
-                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list2(j).t_itemProperty.Replace("'", "''") & "', '', " & list2(j).t_priceProperty & ", 1);"
+                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list2(j).t_itemProperty & "', '', " & list2(j).t_priceProperty & ", 1);"
                     Next
                 ElseIf i = 2 Then
                     For j = 0 To list3.Count - 1
-                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list3(j).t_itemProperty.Replace("'", "''") & "', '', " & list3(j).t_priceProperty & ", 1);"
+                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list3(j).t_itemProperty & "', '', " & list3(j).t_priceProperty & ", 1);"
                     Next
                 Else
                     For j = 0 To list4.Count - 1
-                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list4(j).t_itemProperty.Replace("'", "''") & "', '', " & list4(j).t_priceProperty & ", 1);"
+                        sTypes = sTypes & "insert into productTypeDetails (t_productTypeID,t_name,t_subName,t_price,t_show) values (@pTypeID, '" & list4(j).t_itemProperty & "', '', " & list4(j).t_priceProperty & ", 1);"
                     Next
                 End If
                 doAddProductStuff(sTypes)

@@ -93,7 +93,7 @@ Public Class PopupTests
                    Dim id = Product(33201, "Pasta")
                    Group(id, "Size", 0, 1, "Small", 0, "Large", 3)
                    Dim p = Popup(33201, id)
-                   Fill(p, "t_name_1_1", "Regular", "t_price_1_2", "4", "t_name_1_3", "Family", "t_price_1_3", "7.5",
+                   Fill(p, "t_name_1_1", "Regular", "t_price_1_2", "4", "t_name_1_3", "Family's", "t_price_1_3", "7.5",
                         "t_type_2", "Sauce", "t_typeLong_2", "Pick a sauce", "t_name_2_1", "Pesto")
                    Ui.Ctl(Of ComboBox)(p, "t_min_2").SelectedIndex = 1
                    Ui.Ctl(Of ComboBox)(p, "t_max_2").SelectedIndex = 2
@@ -103,7 +103,7 @@ Public Class PopupTests
                    Assert.Empty(Ui.Boxes)
                    Assert.Equal("Size|Pick Size|0|1;Sauce|Pick a sauce|1|100",
                                 Db.Rows("select t_type, t_typeDesc, t_min, t_max from productTypes where t_productID = @p0 and t_type <> '' order by ID", id))
-                   Assert.Equal("Size|Regular|0;Size|Large|4;Size|Family|7.5;Sauce|Pesto|0",
+                   Assert.Equal("Size|Regular|0;Size|Large|4;Size|Family's|7.5;Sauce|Pesto|0",
                                 Db.Rows("select t.t_type, d.t_name, d.t_price from productTypeDetails d, productTypes t where d.t_productTypeID = t.ID and t.t_productID = @p0 order by d.ID", id))
                    main.Close()
                End Sub)
@@ -150,6 +150,7 @@ Public Class PopupTests
                        Ui.Ctl(Of Button)(p, "btnSave").PerformClick()
                        Assert.Equal({"Error : " & c(3), "Error : There was an error with your input. Please enter text and numbers in the boxes then try again."}, Ui.Boxes)
                        Assert.False(p.IsDisposed)
+                       Assert.Equal("", Db.Rows("select t_type from productTypes where t_productID = @p0", id))
                    Next
                    p.Close()
                    main.Close()
