@@ -90,6 +90,7 @@ Partial Public Class frmPopups
                 myList.Add(subOption)
             Loop
         Catch ex As Exception
+            MsgBox("Error downloading your data! Restart program.")
         Finally
             cmd.Connection.Close()
         End Try
