@@ -33,7 +33,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim k As New Common.Constants
         DBConnection = New SqlConnection(k.DBConnection)
         cboCouponExpiry.SelectedIndex = 0

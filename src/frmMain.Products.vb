@@ -118,7 +118,7 @@ Partial Public Class frmMain
         Return Convert.ToBase64String(IO.File.ReadAllBytes(fileName))
     End Function
     ' smallorlarge 0= small 1=large 
-    Public Function uploadPhoto(ByVal productID As Integer, ByVal bass As String, ByVal smallOrLarge As Integer) As Integer
+    Public Function uploadPhoto(ByVal productID As Integer, ByVal base64Image As String, ByVal smallOrLarge As Integer) As Integer
         Dim sqlQuery As String = ""
         If smallOrLarge = 0 Then
             ' Only one small picture is kept per product: the old row is deleted before the new
@@ -134,7 +134,7 @@ Partial Public Class frmMain
         Dim updateCommand As SqlCommand = New SqlCommand                     ' A SQL command object
         updateCommand.CommandText = sqlQuery                               ' insert SQL command
         updateCommand.Connection = DBConnection                                ' use this connection
-        updateCommand.Parameters.AddWithValue("@image", bass)
+        updateCommand.Parameters.AddWithValue("@image", base64Image)
         Dim updateNumberofRows As Integer
         Try
             DBConnection.Open()                                                ' open connection, could fail
@@ -405,20 +405,20 @@ Partial Public Class frmMain
         Dim selectDataReader As SqlDataReader
         Dim localList As New List(Of productOptions)
 
-        Dim localPriveProperty As productOptions
+        Dim localType As productOptions
         Try
             selectCommand.Connection.Open()
             selectDataReader = selectCommand.ExecuteReader()
-            localPriveProperty = New productOptions
+            localType = New productOptions
             While selectDataReader.Read
                 ' Every row gets a new object, as in the other readers.
-                localPriveProperty.t_typeIDProperty = selectDataReader("ID")
-                localPriveProperty.t_typeProperty = selectDataReader("t_type")
-                localPriveProperty.t_typeDescriptionProperty = selectDataReader("t_typeDesc")
-                localPriveProperty.t_minProperty = selectDataReader("t_min")
-                localPriveProperty.t_maxProperty = selectDataReader("t_max")
-                localList.Add(localPriveProperty)
-                localPriveProperty = New productOptions
+                localType.t_typeIDProperty = selectDataReader("ID")
+                localType.t_typeProperty = selectDataReader("t_type")
+                localType.t_typeDescriptionProperty = selectDataReader("t_typeDesc")
+                localType.t_minProperty = selectDataReader("t_min")
+                localType.t_maxProperty = selectDataReader("t_max")
+                localList.Add(localType)
+                localType = New productOptions
             End While
         Catch ex As Exception
 
@@ -435,19 +435,19 @@ Partial Public Class frmMain
         Dim selectCommand As New SqlCommand(sqlQuery, DBConnection)
         Dim selectDataReader As SqlDataReader
         Dim localList As New List(Of productSubOptions)
-        Dim localPrive As productSubOptions
+        Dim localOption As productSubOptions
         Try
             selectCommand.Connection.Open()
             selectDataReader = selectCommand.ExecuteReader()
-            localPrive = New productSubOptions
+            localOption = New productSubOptions
             While selectDataReader.Read
                 ' t_IDProperty holds the parent option type ID, which links each choice to an
                 ' entry from getProductTypes.
-                localPrive.t_IDProperty = selectDataReader("t_productTypeID")
-                localPrive.t_itemProperty = selectDataReader("t_name")
-                localPrive.t_priceProperty = selectDataReader("t_price")
-                localList.Add(localPrive)
-                localPrive = New productSubOptions
+                localOption.t_IDProperty = selectDataReader("t_productTypeID")
+                localOption.t_itemProperty = selectDataReader("t_name")
+                localOption.t_priceProperty = selectDataReader("t_price")
+                localList.Add(localOption)
+                localOption = New productSubOptions
 
             End While
         Catch ex As Exception

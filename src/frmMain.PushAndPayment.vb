@@ -16,7 +16,7 @@ Partial Public Class frmMain
     ''' the last 30 days. Any other index keeps those without one, including users who never
     ''' ordered.
     ''' </summary>
-    Function getTargetCcustomers(ByVal index As Integer) As List(Of Integer)
+    Function getTargetCustomers(ByVal index As Integer) As List(Of Integer)
         Dim sql As String = ""
         If index = 0 Then
             sql = "select t_userID from users where (t_storeID = @storeID or t_userID in (select t_customerID from orders where t_storeID = @storeID)) and t_push = 1 and t_show = 1"
@@ -101,7 +101,7 @@ Partial Public Class frmMain
             request.Headers.Add("authorization", "Basic " & oneSingnalID(0))
 
             ' The filter targets every subscriber of the app that has a DalviViaID tag. The list
-            ' from getTargetCcustomers is not used here. The message text and store heading are
+            ' from getTargetCustomers is not used here. The message text and store heading are
             ' inserted into the JSON as they are.
             byteArray = System.Text.Encoding.UTF8.GetBytes("{""app_id"": """ & oneSingnalID(1) & """," & """contents"": {""en"": """ & messageTitle & """}," & """headings"": {""en"": """ & fromStore & """}," & """android_background_layout"": {""image"": """ & imagesrc & """, ""headings_color"": ""FF292829"", ""contents_color"": ""FF717274""}," & """filters"": [{""field"": ""tag"", ""key"": ""DalviViaID"", ""relation"": ""exists""}]}")
 
