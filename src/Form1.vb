@@ -49,8 +49,7 @@ Public Class Form1
                     webClient.QueryString.Add("ref", "456")
                     webClient.QueryString.Add("maxsplit", "1")
 
-                    Dim resultString As String = appConstants.SmsBroadcastUrl
-                    Using result = webClient.OpenRead(resultString)
+                    Using result = webClient.OpenRead(appConstants.SmsBroadcastUrl)
 
                         Using reader As StreamReader = New StreamReader(result)
                             Dim json As String = reader.ReadToEnd()

@@ -260,8 +260,7 @@ Partial Public Class frmMain
             End Try
         Next i
 
-        Dim storeHours As New List(Of storeHoursDB)
-        storeHours = getStoreHoursV1(storeID)
+        Dim storeHours As List(Of storeHoursDB) = getStoreHoursV1(storeID)
         ' Anything other than one row per weekday hides the save button, so a partial load can't
         ' be written back over all seven days.
         If storeHours.Count <> 7 Then
@@ -637,9 +636,7 @@ Partial Public Class frmMain
 
 
     Private Sub btnCategory_Click(sender As Object, e As EventArgs) Handles btnCategory.Click
-        Dim products As New List(Of product)
-
-        products = getAllProducts()
+        Dim products As List(Of product) = getAllProducts()
 
         cboProducts.Items.Clear()
 

@@ -160,7 +160,6 @@ Partial Public Class frmMain
         End Try
         ' This runs even when the grid load failed. It rebuilds the list from scratch, and the
         ' store-change handler replaces the list afterwards.
-        allProducts = New List(Of DTO.product)
         allProducts = getAllProductsForAllCategories()
         allProductsWithPopup = New List(Of DTO.popups)
         popup = New DTO.popups
@@ -279,8 +278,7 @@ Partial Public Class frmMain
             resetCoupon()
             ' This is rebuilt again after resetOrderGrid has built it.
             allProductsWithPopup = New List(Of DTO.popups)
-            Dim allProducts As New List(Of DTO.product)
-            allProducts = getAllProductsForAllCategories()
+            Dim allProducts As List(Of DTO.product) = getAllProductsForAllCategories()
             Dim popup As New DTO.popups
             popup.t_productIDProperty = 0
             popup.t_productProperty = "Same options as:"
@@ -307,8 +305,7 @@ Partial Public Class frmMain
         End If
 
         allStores = New List(Of DTO.cboStores)
-        Dim strSQL As String = sql
-        Dim storeCheck As New SqlCommand(strSQL, DBConnection)
+        Dim storeCheck As New SqlCommand(sql, DBConnection)
         ' The parameter is added on both branches; the query in the first branch does not use it.
         storeCheck.Parameters.AddWithValue("@passcode", t_password.Text)
         Dim strReader As SqlDataReader
@@ -335,8 +332,7 @@ Partial Public Class frmMain
         End Try
         If strStoreID > 0 Then
             ' This local list shadows the field; Me.allStores is the list bound to the combo.
-            Dim allStores As New List(Of DTO.cboStores)
-            allStores = populateCBOStores(strStoreID)
+            Dim allStores As List(Of DTO.cboStores) = populateCBOStores(strStoreID)
             If allStores.Count > 0 Then
                 For x = 0 To allStores.Count - 1
                     Dim store As New DTO.cboStores
@@ -384,8 +380,7 @@ Partial Public Class frmMain
         End If
         Dim allStores As New List(Of DTO.cboStores)
 
-        Dim strSQL As String = allLinked
-        Dim storeCheck As New SqlCommand(strSQL, DBConnection)
+        Dim storeCheck As New SqlCommand(allLinked, DBConnection)
         Dim strReader As SqlDataReader
         Try
             With storeCheck.Connection
