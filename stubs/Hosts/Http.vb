@@ -34,8 +34,9 @@ Public Module HttpHosts
         t.Start()
     End Sub
 
-    ' A minimal HTTP/1.1 server: one request a connection, Expect: 100-continue and Content-Length
-    ' bodies; every answer closes its connection.
+    ' A minimal HTTP/1.1 server: one request a connection, Content-Length bodies; every answer
+    ' closes its connection. It sends no "100 Continue": a client that asks for one sends its body
+    ' after its own short wait, while Mono's client, given the 100, now and then waited forever.
     Private Sub Talk(cl As TcpClient)
         cl.ReceiveTimeout = 60000
         Using cl
@@ -53,7 +54,6 @@ Public Module HttpHosts
                 For Each ln In lines.Skip(1)
                     If ln.Contains(":") Then h(ln.Substring(0, ln.IndexOf(":")).Trim()) = ln.Substring(ln.IndexOf(":") + 1).Trim()
                 Next
-                If h.GetValueOrDefault("Expect", "").ToLower() = "100-continue" Then Send(w, Encoding.ASCII.GetBytes("HTTP/1.1 100 Continue" & vbCrLf & vbCrLf))
                 Dim body(CInt(Val(h.GetValueOrDefault("Content-Length"))) - 1) As Byte, got = 0
                 Do While got < body.Length
                     b = s.Read(body, got, body.Length - got)
