@@ -36,39 +36,6 @@ Partial Public Class frmPopups
         Dim type4 As String = t_type_4.Text
 
         ' Every pair of filled-in boxes is compared, whichever boxes are left empty.
-        If type1 <> "" And type2 <> "" And type3 <> "" And type4 <> "" Then
-
-            If type1 = type2 Or
-                type1 = type3 Or
-                    type1 = type4 Or
-                        type2 = type3 Or
-                            type2 = type4 Or
-                                type3 = type4 Then
-
-
-                Return 1
-            End If
-
-        ElseIf type1 <> "" And type2 <> "" And type3 <> "" Then
-
-            If type1 = type2 Or
-                type1 = type3 Or
-                    type2 = type3 Then
-
-                Return 1
-
-            End If
-
-        ElseIf type1 <> "" And type2 <> "" Then
-
-            If type1 = type2 Then
-
-                Return 1
-
-            End If
-
-        End If
-
         If (type1 <> "" And (type1 = type2 Or type1 = type3 Or type1 = type4)) Or
             (type2 <> "" And (type2 = type3 Or type2 = type4)) Or
                 (type3 <> "" And type3 = type4) Then
