@@ -40,16 +40,19 @@ Public Class Form1
                 Using webClient As WebClient = New WebClient
                     webClient.Headers.Add("user-agent", "Mozilla/4.0 (compatible; MSIE 6.0; Windows NT 5.2; .NET CLR 1.0.3705;)")
 
-                    webClient.QueryString.Add("username", "YOUR_SMS_USERNAME")
-                    webClient.QueryString.Add("password", "YOUR_SMS_PASSWORD")
+                    ' The values go URL-encoded in the body of a POST, so the username and password
+                    ' stay out of the address.
+                    Dim values As New Collections.Specialized.NameValueCollection
+                    values.Add("username", "YOUR_SMS_USERNAME")
+                    values.Add("password", "YOUR_SMS_PASSWORD")
                     ' The nine stored digits get the +61 prefix, e.g. 412345678 becomes +61412345678.
-                    webClient.QueryString.Add("to", "+61" & dr("t_mobile"))
-                    webClient.QueryString.Add("from", "BrivoviaPizza")
-                    webClient.QueryString.Add("message", name + "we have a new App, get 10% off your first order! Download iPhone: http://links.example/ios Android: http://links.example/android or: www.shop.example")
-                    webClient.QueryString.Add("ref", "456")
-                    webClient.QueryString.Add("maxsplit", "1")
+                    values.Add("to", "+61" & dr("t_mobile"))
+                    values.Add("from", "BrivoviaPizza")
+                    values.Add("message", name + "we have a new App, get 10% off your first order! Download iPhone: http://links.example/ios Android: http://links.example/android or: www.shop.example")
+                    values.Add("ref", "456")
+                    values.Add("maxsplit", "1")
 
-                    Using result = webClient.OpenRead(appConstants.SmsBroadcastUrl)
+                    Using result = New MemoryStream(webClient.UploadValues(appConstants.SmsBroadcastUrl, values))
 
                         Using reader As StreamReader = New StreamReader(result)
                             Dim json As String = reader.ReadToEnd()

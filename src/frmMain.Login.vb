@@ -296,9 +296,11 @@ Partial Public Class frmMain
 
     Public Sub doLogin(ByVal myID As Integer)
         Dim sql As String = String.Empty
-        ' And binds tighter than Or, so each store code is paired only with its own passcode.
-        ' Either pair loads store 25000 without checking t_passcode.
-        If myID = 457690 And t_password.Text = "<ADMIN_PASSWORD_1>" Or myID = 123456 And t_password.Text = "<ADMIN_PASSWORD_2>" Then
+        ' The two master logins are settings (MasterStoreID1 with MasterPasscode1, MasterStoreID2
+        ' with MasterPasscode2). And binds tighter than Or, so each store code is paired only with
+        ' its own passcode. Either pair loads store 25000 without checking t_passcode.
+        Dim master = Configuration.ConfigurationManager.AppSettings
+        If myID = master("MasterStoreID1") And t_password.Text = master("MasterPasscode1") Or myID = master("MasterStoreID2") And t_password.Text = master("MasterPasscode2") Then
             sql = "select t_storeID, t_store from stores where t_show = 1 and t_storeID = 25000 order by t_storeID asc"
         Else
             sql = "select t_storeID, t_store from stores where t_show = 1 and t_storeID = " & myID & " and t_passcode = @passcode"

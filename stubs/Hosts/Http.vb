@@ -132,8 +132,8 @@ Public Module HttpHosts
                         {"error", New JsonObject From {{"code", "SUCCESS"}, {"description", "OK"}}}}.ToJsonString()
                 End If
 
-            Case "GET /api-adv.php"
-                Dim q = Form(query)
+            Case "GET /api-adv.php", "POST /api-adv.php"
+                Dim q = Form(If(method = "POST", body, query))
                 type = "text/plain"
                 If Text(q, "username") = "" OrElse Text(q, "password") = "" Then
                     answer = "ERROR: Username or password is incorrect"

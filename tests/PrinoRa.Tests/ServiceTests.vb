@@ -124,10 +124,9 @@ Public Class ServiceTests
         form.doSend()
         Dim sent = Records("smsbroadcast")
         Assert.Contains("Jane, we have a new App", sent)
-        ' The "+" of "+61" goes unencoded in the query string, so the service reads it as a space.
-        Assert.Contains("61412000111", sent)
+        Assert.Contains("+61412000111", sent)
         Assert.Contains("G'day, we have a new App", sent)
-        Assert.Contains("61412000222", sent)
+        Assert.Contains("+61412000222", sent)
         Assert.DoesNotContain("12345""", sent)
     End Sub
 End Class
