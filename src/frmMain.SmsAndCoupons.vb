@@ -325,16 +325,13 @@ Partial Public Class frmMain
                     If t_phone2.Length = 10 Then
                         t_phone2 = t_phone2.Substring(1, 9)
                     End If
-                    ' The body is built by plain concatenation without URL encoding, so an "&"
-                    ' would start a new form field. It is removed from the message and the sender.
-                    ' Spaces are also removed from the sender.
-                    doSendWholesaleSMS(t_fullmessage.Replace("&", ""), t_phone2, t_from.Replace(" ", "").Replace("&", ""))
+                    ' Spaces are removed from the sender.
+                    doSendWholesaleSMS(t_fullmessage, t_phone2, t_from.Replace(" ", ""))
                     doAddInvite(t_storeID, t_phone2)
                 Catch ex As Exception
-
+                    ' A failed send or record is reported to the send handler as a gateway error.
+                    Return -2
                 End Try
-                ' This is set after the Try block whatever happened inside it. Once the count and
-                ' list checks pass, the caller always gets 1.
                 doStoreInvite = 1
             Else
                 doStoreInvite = -2
@@ -347,17 +344,18 @@ Partial Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' Counts today's rows for the store using the local year, month and day from Now. Any error is
-    ''' swallowed and the count stays 0, so the 50-a-day check in doStoreInvite then passes.
+    ''' Counts today's rows for the store using the UTC year, month and day, the clock that doAddInvite
+    ''' stores t_date with (GETUTCDATE). Any error is swallowed and the count stays 0, so the 50-a-day
+    ''' check in doStoreInvite then passes.
     ''' </summary>
     Public Function doGetStoreInviteCount(ByVal t_storeID As Integer) As Integer
         Dim SQLQ As String
         SQLQ = "select count(*) as totalCount from invites where t_storeID = @storeID and year(t_date) = @year and month(t_date) = @month and day(t_date) = @day"
         Dim comm As New SqlClient.SqlCommand(SQLQ, DBConnection)
         comm.Parameters.AddWithValue("@storeID", t_storeID)
-        comm.Parameters.AddWithValue("@year", Now.Year)
-        comm.Parameters.AddWithValue("@month", Now.Month)
-        comm.Parameters.AddWithValue("@day", Now.Day)
+        comm.Parameters.AddWithValue("@year", Date.UtcNow.Year)
+        comm.Parameters.AddWithValue("@month", Date.UtcNow.Month)
+        comm.Parameters.AddWithValue("@day", Date.UtcNow.Day)
         Dim dbQuery As SqlClient.SqlDataReader
         Dim t_totalInvites As Integer
         Try
@@ -461,7 +459,7 @@ Partial Public Class frmMain
 
         Try
 
-            Dim postData As String = "message=" & message & "&to=" & phone & "&from=" & from 'this is the data to send to api service
+            Dim postData As String = "message=" & WebUtility.UrlEncode(message) & "&to=" & WebUtility.UrlEncode(phone) & "&from=" & WebUtility.UrlEncode(from) 'this is the data to send to api service
             Dim myCookieJar = New CookieContainer()
 
             Dim ec As New System.Text.UTF8Encoding()
@@ -489,8 +487,8 @@ Partial Public Class frmMain
             newStream.Write(data, 0, data.Length)
             newStream.Close()
 
-            ' GetResponse throws on a non-success status. The catch below absorbs it, so the
-            ' function still returns 1.
+            ' GetResponse throws on a non-success status. The catch below hands it on to
+            ' doStoreInvite, which reports the send as failed.
             Dim myhttpresponse As HttpWebResponse = myrequest.GetResponse
             myCookieJar.Add(myhttpresponse.Cookies)
 
@@ -498,7 +496,7 @@ Partial Public Class frmMain
             Dim returnstring As String = sr.ReadToEnd
             sr.Close()
         Catch ex As Exception
-
+            Throw
         End Try
 
         Return 1

@@ -10,6 +10,16 @@ Public Class ServiceTests
         End Using
     End Function
 
+    ''' <summary>While On, requests to a registered address go to one the stand-in refuses (404).</summary>
+    Private Class Refused
+        Implements IWebRequestCreate
+        Public Shared [On] As Boolean
+
+        Public Function Create(uri As Uri) As WebRequest Implements IWebRequestCreate.Create
+            Return WebRequest.CreateHttp(If([On], New Uri(uri, "/refused" & uri.AbsolutePath), uri))
+        End Function
+    End Class
+
     Private Shared Sub Invites(storeID As Integer)
         Db.Exec("insert into inviteStores (t_storeID, t_basic, t_secret, t_message, t_iOS, t_android, t_store) values (@p0, 'key" & storeID & "', 'app" & storeID & "', 'Order with our app today', 'ios.link', 'android.link', 'Pizza " & storeID & "')", storeID)
     End Sub
@@ -51,7 +61,7 @@ Public Class ServiceTests
                        keyDown.Invoke(f, {New KeyEventArgs(k)})
                    Next
                    Assert.Equal("0412345678", f.lblSMSNumber.Text)
-                   f.t_inviteMessage.Text = "Try our new app, 10% off"
+                   f.t_inviteMessage.Text = "Pizza & wings: 1 + 1 = 10% off"
                    f.btnSms_Send.PerformClick()
                    Assert.Equal("Sent: Your SMS has been sent.", Ui.Boxes.Last())
                    ' Three in one run: each reply must be closed for the next to go out.
@@ -60,11 +70,24 @@ Public Class ServiceTests
                        f.btnSms_Send.PerformClick()
                    Next
                    Dim sent = Records("wholesalesms")
-                   Assert.Contains("Try our new app, 10% off iPhone: ios.link, Android: android.link.", sent)
+                   Assert.Contains("Pizza & wings: 1 + 1 = 10% off iPhone: ios.link, Android: android.link.", sent)
                    Assert.True({"412345678", "498765432", "411222333"}.All(Function(n) sent.Contains(n)), sent)
                    Assert.Equal(1, CInt(Db.Scalar("select count(*) from invites where t_storeID = 35101 and t_mobile = '412345678'")))
                    Assert.Equal(3, CInt(Db.Scalar("select count(*) from invites where t_storeID = 35101")))
-                   Assert.Equal("Try our new app, 10% off", Db.Scalar("select t_message from inviteStores where t_storeID = 35101"))
+                   Assert.Equal("Pizza & wings: 1 + 1 = 10% off", Db.Scalar("select t_message from inviteStores where t_storeID = 35101"))
+                   ' A gateway that refuses the send: the failure is shown, nothing is recorded or saved.
+                   WebRequest.RegisterPrefix(New PrinoRa.Common.Constants().WholesaleSmsUrl, New Refused())
+                   Refused.On = True
+                   Try
+                       f.lblSMSNumber.Text = "0400111222"
+                       f.t_inviteMessage.Text = "Not sent, not saved"
+                       f.btnSms_Send.PerformClick()
+                   Finally
+                       Refused.On = False
+                   End Try
+                   Assert.Equal("Error connecting to gateway: We could not send your SMS.", Ui.Boxes.Last())
+                   Assert.Equal(3, CInt(Db.Scalar("select count(*) from invites where t_storeID = 35101")))
+                   Assert.Equal("Pizza & wings: 1 + 1 = 10% off", Db.Scalar("select t_message from inviteStores where t_storeID = 35101"))
                    f.Close()
                End Sub)
     End Sub
@@ -73,8 +96,9 @@ Public Class ServiceTests
     Public Sub SmsInviteRefusesAShortNumberAndTheFiftyFirstOfTheDay()
         Ui.Run(Sub()
                    Invites(35201)
+                   ' Dated as doAddInvite stores them, in UTC.
                    For i = 1 To 50
-                       Db.Exec("insert into invites (t_storeID, t_mobile, t_date) values (35201, '400000000', @p0)", Now)
+                       Db.Exec("insert into invites (t_storeID, t_mobile, t_date) values (35201, '400000000', @p0)", Date.UtcNow)
                    Next
                    Dim f = Screen.LoggedIn(35201)
                    Screen.Tab(f, "metroTabPage7")
@@ -82,8 +106,19 @@ Public Class ServiceTests
                    f.btnSms_Send.PerformClick()
                    Assert.Equal("Invalid Mobile Number: Please enter a 10 digit mobile number.", Ui.Boxes.Last())
                    f.lblSMSNumber.Text = "0412345678"
-                   f.btnSms_Send.PerformClick()
+                   ' In a zone whose date isn't UTC's: UTC-12 before noon UTC, UTC+14 after.
+                   Dim tz = Environment.GetEnvironmentVariable("TZ")
+                   Environment.SetEnvironmentVariable("TZ", If(Date.UtcNow.Hour < 12, "Etc/GMT+12", "Etc/GMT-14"))
+                   TimeZoneInfo.ClearCachedData()
+                   Try
+                       Assert.NotEqual(Date.UtcNow.Date, Now.Date)
+                       f.btnSms_Send.PerformClick()
+                   Finally
+                       Environment.SetEnvironmentVariable("TZ", tz)
+                       TimeZoneInfo.ClearCachedData()
+                   End Try
                    Assert.Equal("Too many invites!: You can only invite 50 customers per day!", Ui.Boxes.Last())
+                   Assert.Equal(50, CInt(Db.Scalar("select count(*) from invites where t_storeID = 35201")))
                    f.Close()
                End Sub)
     End Sub
