@@ -353,9 +353,10 @@ Partial Public Class frmMain
         SQLQ = "select count(*) as totalCount from invites where t_storeID = @storeID and year(t_date) = @year and month(t_date) = @month and day(t_date) = @day"
         Dim comm As New SqlClient.SqlCommand(SQLQ, DBConnection)
         comm.Parameters.AddWithValue("@storeID", t_storeID)
-        comm.Parameters.AddWithValue("@year", Date.UtcNow.Year)
-        comm.Parameters.AddWithValue("@month", Date.UtcNow.Month)
-        comm.Parameters.AddWithValue("@day", Date.UtcNow.Day)
+        Dim today As Date = Date.UtcNow
+        comm.Parameters.AddWithValue("@year", today.Year)
+        comm.Parameters.AddWithValue("@month", today.Month)
+        comm.Parameters.AddWithValue("@day", today.Day)
         Dim dbQuery As SqlClient.SqlDataReader
         Dim t_totalInvites As Integer
         Try
